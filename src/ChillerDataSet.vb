@@ -1,0 +1,6 @@
+Partial Class ChillerDataSet
+    Partial Public Class tbl_FattoriConverisoneOlioDataTable
+
+    End Class
+
+End Class

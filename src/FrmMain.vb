@@ -199,7 +199,7 @@ Dim mySecondColor As Color = Color.FromArgb(13209441)
         RIFERIMENTO = ""
         CLIENTE = ""
 
-        Dim frmtmp As New frmPrincipale
+        Dim frmtmp As frmPrincipale = frmPrincipale
         frmtmp.Show()
         frmtmp.LblRevision.Text = LblRevision.Text
         frmPrincipale.Cursor = Cursors.Default

@@ -3,6 +3,9 @@ Option Explicit On
 Imports System.Math
 Partial Module ICE
 
+    ' Counts the calls of Aggiornamento_Calcolo_ICE for the debug trace.
+    Dim giro As Integer
+
     ''' <summary>
     ''' Recomputes the evaporator and condenser balance at the current pressures. The results are
     ''' ratios of needed to available, so a value above 1 means the design falls short.

@@ -1,10 +1,28 @@
 Imports PdfSharp
 Imports PdfSharp.Drawing
 Imports PdfSharp.Pdf
+' PDFsharp 6 draws with its own types and renamed the style enum XFontStyleEx.
+Imports Point = PdfSharp.Drawing.XPoint
+Imports Rectangle = PdfSharp.Drawing.XRect
+Imports XFontStyle = PdfSharp.Drawing.XFontStyleEx
 
 Module pdf
     Public gfxVett(6) As XGraphics
     Public n As Integer = 0
+
+    Sub New()
+        Fonts.GlobalFontSettings.FontResolver = New PdfFontResolver
+    End Sub
+
+    ''' <summary>
+    ''' PDFsharp 6 reads an image from a stream, so the resource is passed on as PNG.
+    ''' </summary>
+    Private Function XImmagine(ByVal immagine As Image) As XImage
+        Dim flusso As New System.IO.MemoryStream
+        immagine.Save(flusso, Imaging.ImageFormat.Png)
+        flusso.Position = 0
+        Return XImage.FromStream(flusso)
+    End Function
 
     ''' <summary>
     ''' This builds the comparison sheet: one page for every six model columns of ChillerGridOutput,
@@ -30,14 +48,14 @@ Module pdf
         myDocument.Info.Title = "Seldelio Lanrotec"
 
         Dim activePen As XPen = New XPen(XColor.FromArgb(255, 0, 0))
-        Dim normalPen As XPen = New XPen(Color.White)
-        Dim normalLargePen As XPen = New XPen(Color.Orange)
+        Dim normalPen As XPen = New XPen(XColors.White)
+        Dim normalLargePen As XPen = New XPen(XColors.Orange)
 
 
-        Dim activeBrush As XSolidBrush = New XSolidBrush(Color.Orange)
-        Dim normalBrush As XSolidBrush = New XSolidBrush(Color.FromArgb(255, 210, 127))
-        Dim clearBrush As XSolidBrush = New XSolidBrush(Color.FromArgb(255, 231, 186))
-        Dim grayBrush As XSolidBrush = New XSolidBrush(Color.FromArgb(125, 118, 100))
+        Dim activeBrush As XSolidBrush = New XSolidBrush(XColors.Orange)
+        Dim normalBrush As XSolidBrush = New XSolidBrush(XColor.FromArgb(255, 210, 127))
+        Dim clearBrush As XSolidBrush = New XSolidBrush(XColor.FromArgb(255, 231, 186))
+        Dim grayBrush As XSolidBrush = New XSolidBrush(XColor.FromArgb(125, 118, 100))
 
 
 
@@ -81,7 +99,7 @@ Module pdf
             gfx.DrawString(text, fontSottoTitolo, XBrushes.Black, pt, XStringFormats.TopLeft)
 
             ' LOGO
-            Dim im As XImage = XImage.FromGdiPlusImage(My.Resources.logo_seldelio3)
+            Dim im As XImage = XImmagine(My.Resources.logo_seldelio3)
             gfx.DrawImage(im, 20, 20, im.PointWidth * 0.5, im.PointHeight * 0.5)
 
             Dim xx, yy, w, h, dy As Integer
@@ -299,16 +317,16 @@ Module pdf
             ' shows ICEP, smaller and lower.
             Select Case myfrm.CurrentImage
                 Case "ICE"
-                    Dim im4 As XImage = XImage.FromGdiPlusImage(My.Resources.ICE)
+                    Dim im4 As XImage = XImmagine(My.Resources.ICE)
                     gfx.DrawImage(im4, 300, 620, im4.PointWidth * 0.34, im4.PointHeight * 0.34)
                 Case "PCW"
-                    Dim im5 As XImage = XImage.FromGdiPlusImage(My.Resources.PCW)
+                    Dim im5 As XImage = XImmagine(My.Resources.PCW)
                     gfx.DrawImage(im5, 360, 620, im5.PointWidth * 0.34, im5.PointHeight * 0.34)
                 Case "HLS"
-                    Dim im5 As XImage = XImage.FromGdiPlusImage(My.Resources.HLS)
+                    Dim im5 As XImage = XImmagine(My.Resources.HLS)
                     gfx.DrawImage(im5, 360, 620, im5.PointWidth * 0.34, im5.PointHeight * 0.34)
                 Case Else
-                    Dim im5 As XImage = XImage.FromGdiPlusImage(My.Resources.ICEP)
+                    Dim im5 As XImage = XImmagine(My.Resources.ICEP)
                     gfx.DrawImage(im5, 250, 640, im5.PointWidth * 0.22, im5.PointHeight * 0.22)
             End Select
 
@@ -344,14 +362,14 @@ Module pdf
         myDocument.Info.Title = "Seldelio Lanrotec"
 
         Dim activePen As XPen = New XPen(XColor.FromArgb(255, 0, 0))
-        Dim normalPen As XPen = New XPen(Color.White)
-        Dim normalLargePen As XPen = New XPen(Color.Orange)
+        Dim normalPen As XPen = New XPen(XColors.White)
+        Dim normalLargePen As XPen = New XPen(XColors.Orange)
 
 
-        Dim activeBrush As XSolidBrush = New XSolidBrush(Color.Orange)
-        Dim normalBrush As XSolidBrush = New XSolidBrush(Color.FromArgb(255, 210, 127))
-        Dim clearBrush As XSolidBrush = New XSolidBrush(Color.FromArgb(255, 231, 186))
-        Dim grayBrush As XSolidBrush = New XSolidBrush(Color.FromArgb(125, 118, 100))
+        Dim activeBrush As XSolidBrush = New XSolidBrush(XColors.Orange)
+        Dim normalBrush As XSolidBrush = New XSolidBrush(XColor.FromArgb(255, 210, 127))
+        Dim clearBrush As XSolidBrush = New XSolidBrush(XColor.FromArgb(255, 231, 186))
+        Dim grayBrush As XSolidBrush = New XSolidBrush(XColor.FromArgb(125, 118, 100))
 
         Dim text As String = ""
 
@@ -376,7 +394,7 @@ Module pdf
         pt = New Point(390, 115)
         gfx.DrawString(text, fontSottoTitolo, XBrushes.Black, pt, XStringFormats.TopLeft)
 
-        Dim im As XImage = XImage.FromGdiPlusImage(My.Resources.logo_seldelio3)
+        Dim im As XImage = XImmagine(My.Resources.logo_seldelio3)
         gfx.DrawImage(im, 20, 20, im.PointWidth * 0.5, im.PointHeight * 0.5)
 
         Dim xx, yy, w, h, dy As Integer
@@ -724,16 +742,16 @@ Module pdf
 
         Select Case myfrmPartNumber.CurrentImage
             Case "ICE"
-                Dim im4 As XImage = XImage.FromGdiPlusImage(My.Resources.ICE)
+                Dim im4 As XImage = XImmagine(My.Resources.ICE)
                 gfx.DrawImage(im4, 300, 620, im4.PointWidth * 0.34, im4.PointHeight * 0.34)
             Case "PCW"
-                Dim im5 As XImage = XImage.FromGdiPlusImage(My.Resources.PCW)
+                Dim im5 As XImage = XImmagine(My.Resources.PCW)
                 gfx.DrawImage(im5, 360, 620, im5.PointWidth * 0.34, im5.PointHeight * 0.34)
             Case "HLS"
-                Dim im5 As XImage = XImage.FromGdiPlusImage(My.Resources.HLS)
+                Dim im5 As XImage = XImmagine(My.Resources.HLS)
                 gfx.DrawImage(im5, 360, 620, im5.PointWidth * 0.34, im5.PointHeight * 0.34)
             Case Else
-                Dim im5 As XImage = XImage.FromGdiPlusImage(My.Resources.ICEP)
+                Dim im5 As XImage = XImmagine(My.Resources.ICEP)
                 gfx.DrawImage(im5, 250, 640, im5.PointWidth * 0.22, im5.PointHeight * 0.22)
         End Select
 

@@ -1,0 +1,49 @@
+Imports System.Reflection
+' The tests share the program's modules and default forms, so they run one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' What the tests need to drive the program as a person does: its default forms, and its event
+''' handlers, which are private.
+''' </summary>
+Module Prova
+
+    Function Moduli() As HYPERCHILL_40.My.MyProject.MyForms
+        Return HYPERCHILL_40.My.MyProject.Forms
+    End Function
+
+    ''' <summary>Calls the private handler of a form, as its event would.</summary>
+    Function Evento(ByVal form As Object, ByVal nome As String, ParamArray ByVal argomenti() As Object) As Object
+        Return form.GetType.GetMethod(nome, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).Invoke(form, argomenti)
+    End Function
+
+    ''' <summary>Opens frmMain with the agreement accepted and the language set.</summary>
+    Function ApriMain(Optional ByVal lingua As String = "EN") As HYPERCHILL_40.frmMain
+        MyLingua = lingua
+        Agreement = True
+        WriteConfiguration()
+        Dim main = Moduli.frmMain
+        main.Show()
+        Return main
+    End Function
+
+    ''' <summary>Enters frmPrincipale from frmMain, as the Enter button does.</summary>
+    Function ApriPrincipale(Optional ByVal lingua As String = "EN") As HYPERCHILL_40.frmPrincipale
+        ApriMain(lingua).cmdEntra.PerformClick()
+        Return Moduli.frmPrincipale
+    End Function
+End Module
+
+''' <summary>
+''' Closes every form a test left open, so that each test starts from the program's start.
+''' </summary>
+Public MustInherit Class ProvaForm
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each aperto In Application.OpenForms.Cast(Of Form).ToList
+            aperto.Close()
+            aperto.Dispose()
+        Next
+    End Sub
+End Class

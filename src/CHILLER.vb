@@ -15,22 +15,22 @@ Public Class CHILLER
     ''' </summary>
     Public Property indice As Object = 0
     Public Property Frequenza As String
-    Public Property ResaFrigorifera_kW As Double?
-    Public Property PortataAcqua_m3_h As Double?
-    Public Property TempIngressoAcqua As Double?
-    Public Property TempUscitaAcqua As Double?
-    Public Property TempCondensazione As Double?
-    Public Property FoulingFactor As Double?
-    Public Property PerditeDiCaricoAcqua As Double?
-    Public Property Pressione_aspirazione_compressore_bara As Double?
-    Public Property Pressione_mandata_compressore_bara As Double?
-    Public Property CaloreDissipatoAlCondensatore_kW As Double?
-    Public Property PotenzaAssorbitaCompressore_kW As Double?
+    Public Property ResaFrigorifera_kW As Double
+    Public Property PortataAcqua_m3_h As Double
+    Public Property TempIngressoAcqua As Double
+    Public Property TempUscitaAcqua As Double
+    Public Property TempCondensazione As Double
+    Public Property FoulingFactor As Double
+    Public Property PerditeDiCaricoAcqua As Double
+    Public Property Pressione_aspirazione_compressore_bara As Double
+    Public Property Pressione_mandata_compressore_bara As Double
+    Public Property CaloreDissipatoAlCondensatore_kW As Double
+    Public Property PotenzaAssorbitaCompressore_kW As Double
     Public Property PercentualeDiGlicole As Double?
-    Public Property PortataAcquaAlCondensatore_m3_h As Double?
-    Public Property PerditeDiCaricoAlCondensatore As Double?
-    Public Property TempAcquaIngressoCondensatore As Double?
-    Public Property TempAcquaUscitaCondensatore As Double?
+    Public Property PortataAcquaAlCondensatore_m3_h As Double
+    Public Property PerditeDiCaricoAlCondensatore As Double
+    Public Property TempAcquaIngressoCondensatore As Double
+    Public Property TempAcquaUscitaCondensatore As Double
     Public Property TipoRefrigerante As String
     Public Property FluidoRaffreddamentoAlCondensatore As String
     Public Property TipoDiVentilatore As String
@@ -46,31 +46,29 @@ Public Class CHILLER
     Public Property TipoDiPompa As String
     Public Property PrevalenzaPompa As String
     Public Property AttacchiAcqua As String
-    Public Property Altezza As Double?
-    Public Property Larghezza As Double?
-    Public Property Profondità As Double?
-    Public Property Peso As Double?
+    Public Property Altezza As Double
+    Public Property Larghezza As Double
+    Public Property Profondità As Double
+    Public Property Peso As Double
     Public Property ClasseProtezioneElettrica As String
-    Public Property CapacitàSerbatoio As Double?
-    Public Property PressioneDiProgetto As Double?
-    Public Property TemperaturaAmbiente As Double?
-    Public Property TemperaturaAmbienteMin As Double?
-    Public Property ResaFrigoriferaRichiesta As Double?
-    Public Property PortataVentilatoreCentrifugo As Double?
-    Public Property PrevalenzaVentilatoreCentrifugo As Double?
-    Public Property PortataRichiesta As Double?
-    Public Property PotenzaRichiesta As Double?
+    Public Property CapacitàSerbatoio As Double
+    Public Property PressioneDiProgetto As Double
+    Public Property TemperaturaAmbiente As Double
+    Public Property TemperaturaAmbienteMin As Double
+    Public Property ResaFrigoriferaRichiesta As Double
+    Public Property PortataVentilatoreCentrifugo As Double
+    Public Property PrevalenzaVentilatoreCentrifugo As Double
+    Public Property PortataRichiesta As Double
+    Public Property PotenzaRichiesta As Double
     ''' <summary>
-    ''' Non-nullable, unlike the capacity fields, so CompareTo never meets a missing value; 0 is the
-    ''' default until a selection sets it.
+    ''' CompareTo sorts on this value; 0 is the default until a selection sets it.
     ''' </summary>
     Public Property scartoPotenzaAssoluto As Double
     Public Property scartoPotenza As Double
     Public Property T_amb_minima As Double
     Public Property T_WOut_minima As Double
     ''' <summary>
-    ''' Nullable Doubles start at 0 rather than Nothing, so reading .Value on a new unit gives 0
-    ''' instead of throwing. Strings start as "" rather than Nothing. Any new property must be set
+    ''' Doubles start at 0 and Strings start as "" rather than Nothing. Any new property must be set
     ''' here, in AzzeraChiller and in UgualeA, or resets and copies will skip it.
     ''' </summary>
     Public Sub New()

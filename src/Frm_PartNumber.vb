@@ -30,7 +30,7 @@ Partial Public Class Frm_PartNumber
     Public id As Integer
     Public WaterOutletTemp As Double
     Public fase As String
-    Dim ht As Hashtable
+    Dim ht As New Hashtable
     Public loaded As Boolean
     Public Famiglia As String
     Public CurrentImage As String

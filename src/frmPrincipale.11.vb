@@ -213,7 +213,7 @@ Partial Public Class frmPrincipale
 
     Private Sub ToolStripMenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem5.Click
         If MessageBox.Show("delete all items?", "", MessageBoxButtons.OKCancel, MessageBoxIcon.Asterisk) = DialogResult.OK Then
-            ToolStripMenuItem1_Click(sender, e)
+            ToolStripMenuItem2_Click(sender, e)
             cancella_elemento()
         End If
 

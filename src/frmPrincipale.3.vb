@@ -515,25 +515,25 @@ Partial Public Class frmPrincipale
         Dim c As CHILLER = MYCHILLER
 
         'memorizzo sempre in °C
-        TING = MaskEdBox_3.Text.Replace(".", ",")
+        TING = CDbl(MaskEdBox_3.Text.Replace(".", ","))
         If optFarenheit.Checked Then
             TING = UM.Converti_F_C(TING)
         End If
         c.TempIngressoAcqua = TING
 
-        TOUT = MaskEdBox_6.Text.Replace(".", ",")
+        TOUT = CDbl(MaskEdBox_6.Text.Replace(".", ","))
         If optFarenheit.Checked Then
             TOUT = UM.Converti_F_C(TOUT)
         End If
         c.TempUscitaAcqua = TOUT
 
-        TAMB = MaskEdBox_12.Text.Replace(".", ",")
+        TAMB = CDbl(MaskEdBox_12.Text.Replace(".", ","))
         If optFarenheit.Checked Then
             TAMB = UM.Converti_F_C(TAMB)
         End If
         c.TemperaturaAmbiente = TAMB
 
-        TAMB_minima = MaskEdBox_13.Text.Replace(".", ",")
+        TAMB_minima = CDbl(MaskEdBox_13.Text.Replace(".", ","))
         If optFarenheit.Checked Then
             TAMB_minima = UM.Converti_F_C(TAMB_minima)
         End If

@@ -40,4 +40,29 @@ Public Class AvvioTests
         main.Close()
     End Sub
 
+    <Fact>
+    Public Sub UnaBandieraTraduceIlFormERestaAlProssimoAvvio()
+        Dim main = ApriMain("IT")
+        Evento(main, "cmdItalia_Click", main.cmdGermania, EventArgs.Empty)
+        Assert.Equal(Lingua("frmMain", "cmdEntra", "DE"), main.cmdEntra.Text)
+        main.Close()
+
+        MyLingua = "IT"
+        Moduli.frmMain.Show()
+        Assert.Equal("DE", MyLingua)
+        Assert.Equal(Lingua("frmMain", "cmdEntra", "DE"), Moduli.frmMain.cmdEntra.Text)
+        Moduli.frmMain.Close()
+    End Sub
+
+    <Fact>
+    Public Sub EntraApreFrmPrincipaleEChiudeFrmMain()
+        Dim main = ApriMain()
+        main.cmdEntra.PerformClick()
+        Dim principale = Moduli.frmPrincipale
+        Assert.True(principale.Visible)
+        Assert.True(main.IsDisposed)
+        Assert.Equal(3, principale.cmbOil.Items.Count)
+        Assert.True(principale.cmbChiller.Items.Count > 0)
+        principale.Close()
+    End Sub
 End Class

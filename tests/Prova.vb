@@ -47,3 +47,26 @@ Public MustInherit Class ProvaForm
         Next
     End Sub
 End Class
+
+''' <summary>
+''' Answers the message boxes a handler shows, as a person would press OK, and keeps their texts.
+''' </summary>
+Public Class Messaggi
+    Implements IDisposable
+
+    Public ReadOnly Testi As New List(Of String)
+    Private WithEvents Orologio As New Timer With {.Interval = 50, .Enabled = True}
+
+    Private Sub Orologio_Tick(sender As Object, e As EventArgs) Handles Orologio.Tick
+        For Each aperto In Application.OpenForms.Cast(Of Form).ToList
+            If aperto.GetType.Name = "MessageBoxForm" Then
+                Testi.Add(aperto.GetType.GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(aperto))
+                aperto.Close()
+            End If
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Orologio.Dispose()
+    End Sub
+End Class

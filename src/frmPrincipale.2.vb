@@ -183,6 +183,7 @@ Partial Public Class frmPrincipale
         Dim chillerRow As ChillerDataSet.tblPage1_chillerRow() = CType(AdapterChillerTemp.GetData.Select(selezioneAttuale), ChillerDataSet.tblPage1_chillerRow())
         With Me.cmbChiller
             .DataSource = chillerRow
+            .SelectedIndex = -1
             .Text = "(none)"
             .DisplayMember = "Modello"
             .ValueMember = "ID"

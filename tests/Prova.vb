@@ -40,7 +40,11 @@ End Module
 Public MustInherit Class ProvaForm
     Implements IDisposable
 
+    ''' <summary>Every message box the test meets is answered, and its text kept.</summary>
+    Protected ReadOnly Risposte As New Messaggi
+
     Public Sub Dispose() Implements IDisposable.Dispose
+        Risposte.Dispose()
         For Each aperto In Application.OpenForms.Cast(Of Form).ToList
             aperto.Close()
             aperto.Dispose()
@@ -70,3 +74,28 @@ Public Class Messaggi
         Orologio.Dispose()
     End Sub
 End Class
+
+Module Selezione
+
+    ''' <summary>Sets the frequency, family and condensing type and picks the model, as a person does.</summary>
+    Sub Scegli(ByVal p As HYPERCHILL_40.frmPrincipale, ByVal famiglia As RadioButton, ByVal condensazione As RadioButton, ByVal modello As String, Optional ByVal hz60 As Boolean = False)
+        p.optSelezioneManuale.Checked = True
+        If hz60 Then p.opt60Hz.Checked = True Else p.opt50Hz.Checked = True
+        famiglia.Checked = True
+        condensazione.Checked = True
+        p.cmbChiller.SelectedIndex = Modelli(p).IndexOf(modello)
+    End Sub
+
+    Function Modelli(ByVal p As HYPERCHILL_40.frmPrincipale) As List(Of String)
+        Return p.cmbChiller.Items.Cast(Of Object).Select(Function(r) CStr(r("Modello"))).ToList
+    End Function
+
+    Sub Go(ByVal p As HYPERCHILL_40.frmPrincipale)
+        Evento(p, "cmdGO_Click", p.cmdGO, EventArgs.Empty)
+    End Sub
+
+    ''' <summary>The value in a row of a model column of the result grid (columns 0 and 1 are labels).</summary>
+    Function Cella(ByVal p As HYPERCHILL_40.frmPrincipale, ByVal riga As Integer, Optional ByVal colonna As Integer = 2) As Object
+        Return p.ChillerGridOutput.Rows(riga).Cells(colonna).Value
+    End Function
+End Module

@@ -53,20 +53,31 @@ Public MustInherit Class ProvaForm
 End Class
 
 ''' <summary>
-''' Answers the message boxes a handler shows, as a person would press OK, and keeps their texts.
+''' Answers the dialogs a handler opens, as a person would: a message box with its first button
+''' (OK), a file dialog with the name in Salva. The message texts are kept.
 ''' </summary>
 Public Class Messaggi
     Implements IDisposable
 
     Public ReadOnly Testi As New List(Of String)
+    Public Salva As String
     Private WithEvents Orologio As New Timer With {.Interval = 50, .Enabled = True}
+
+    Private Shared Function Campo(ByVal oggetto As Object, ByVal nome As String) As Object
+        Return oggetto.GetType.GetField(nome, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(oggetto)
+    End Function
 
     Private Sub Orologio_Tick(sender As Object, e As EventArgs) Handles Orologio.Tick
         For Each aperto In Application.OpenForms.Cast(Of Form).ToList
-            If aperto.GetType.Name = "MessageBoxForm" Then
-                Testi.Add(aperto.GetType.GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(aperto))
-                aperto.Close()
-            End If
+            Select Case aperto.GetType.Name
+                Case "MessageBoxForm"
+                    Testi.Add(Campo(aperto, "msgbox_text"))
+                    CType(Campo(aperto, "buttons"), Button())(0).PerformClick()
+                Case "DialogForm"
+                    Dim dialogo = CType(aperto.GetType.GetField("owner", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(aperto), FileDialog)
+                    CType(GetType(FileDialog).GetField("fileNameComboBox", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(dialogo), ComboBox).Text = Salva
+                    GetType(FileDialog).GetMethod("OnClickOpenSaveButton", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(dialogo, {Nothing, EventArgs.Empty})
+            End Select
         Next
     End Sub
 
@@ -97,5 +108,26 @@ Module Selezione
     ''' <summary>The value in a row of a model column of the result grid (columns 0 and 1 are labels).</summary>
     Function Cella(ByVal p As HYPERCHILL_40.frmPrincipale, ByVal riga As Integer, Optional ByVal colonna As Integer = 2) As Object
         Return p.ChillerGridOutput.Rows(riga).Cells(colonna).Value
+    End Function
+End Module
+
+Module Risultati
+
+    ''' <summary>Rates three models in manual mode, as three GOs give three result columns.</summary>
+    Function TreColonne() As HYPERCHILL_40.frmPrincipale
+        Dim p = ApriPrincipale()
+        For Each modello In {"ICEP 002 - W", "ICEP 003 - W", "ICEP 005 - W"}
+            Scegli(p, p.RB_Icep, p.optVentilatoriAssiali, modello)
+            Go(p)
+        Next
+        Return p
+    End Function
+
+    Function Intestazioni(ByVal p As HYPERCHILL_40.frmPrincipale) As String
+        Return String.Join(",", p.ChillerGridOutput.Columns.Cast(Of DataGridViewColumn).Skip(2).Select(Function(c) c.HeaderText))
+    End Function
+
+    Function Spunte(ByVal p As HYPERCHILL_40.frmPrincipale) As String
+        Return String.Join(",", Enumerable.Range(2, p.ChillerGridOutput.ColumnCount - 2).Select(Function(c) Cella(p, 25, c)))
     End Function
 End Module

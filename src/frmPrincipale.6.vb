@@ -113,9 +113,12 @@ Partial Public Class frmPrincipale
 
     ''' <summary>
     ''' Copies the current chiller data into slot Selezione_Attuale of CHILLER_SELEZIONATO after
-    ''' recomputing its glycol share. Selezione_Attuale must be a valid index of that array.
+    ''' recomputing its glycol share. The slot follows the grid's columns, so the array grows
+    ''' with them.
     ''' </summary>
     Private Sub MemorizzaChiller(ByVal Selezione_Attuale As Integer)
+        If Selezione_Attuale > UBound(CHILLER_SELEZIONATO) Then ReDim Preserve CHILLER_SELEZIONATO(Selezione_Attuale)
+        If CHILLER_SELEZIONATO(Selezione_Attuale) Is Nothing Then CHILLER_SELEZIONATO(Selezione_Attuale) = New CHILLER
         Dim NewChiller As CHILLER = MYCHILLER
         Dim c1, c2 As Double
         Dim TESTO_LINEA As String

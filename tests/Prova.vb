@@ -61,6 +61,9 @@ Public Class Messaggi
 
     Public ReadOnly Testi As New List(Of String)
     Public Salva As String
+    ''' <summary>Run on the next other modal form that opens, which is closed after it.</summary>
+    Public Dentro As Action(Of Form)
+    Public Errore As Exception
     Private WithEvents Orologio As New Timer With {.Interval = 50, .Enabled = True}
 
     Private Shared Function Campo(ByVal oggetto As Object, ByVal nome As String) As Object
@@ -77,6 +80,20 @@ Public Class Messaggi
                     Dim dialogo = CType(aperto.GetType.GetField("owner", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(aperto), FileDialog)
                     CType(GetType(FileDialog).GetField("fileNameComboBox", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(dialogo), ComboBox).Text = Salva
                     GetType(FileDialog).GetMethod("OnClickOpenSaveButton", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(dialogo, {Nothing, EventArgs.Empty})
+                Case Else
+                    If aperto.Modal AndAlso Dentro IsNot Nothing Then
+                        Dim azione = Dentro
+                        Dentro = Nothing
+                        ' Run after this tick, so that the dialogs it opens are answered too.
+                        aperto.BeginInvoke(Sub()
+                                               Try
+                                                   azione(aperto)
+                                               Catch ex As Exception
+                                                   Errore = ex
+                                               End Try
+                                               aperto.Close()
+                                           End Sub)
+                    End If
             End Select
         Next
     End Sub

@@ -382,7 +382,7 @@ Module pdf
         Dim gfx As XGraphics = XGraphics.FromPdfPage(myPage)
 
         text = MyHashTable.Item("Product")
-        If text > 22 Then
+        If text.Length > 22 Then
             Dim offSet As Integer = (text.Length - 22) * 13
             pt = New Point(245 - offSet, 85)
         End If

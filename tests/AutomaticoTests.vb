@@ -5,19 +5,11 @@ Public Class AutomaticoTests
         Dim p = ApriPrincipale()
         p.optSelezioneAutomatica.Checked = True
         If hz60 Then p.opt60Hz.Checked = True
-        Select Case condensazione
-            Case "C" : p.optVentilatoriCentrifughi.Checked = True
-            Case "W" : p.OptCondensazioneAcqua.Checked = True
-            Case Else : p.optVentilatoriAssiali.Checked = True
-        End Select
+        Radio(p, condensazione).Checked = True
         p.MaskEdBox_1.Text = carico
         ' Leaving the box, as a person does on the way to GO.
         Evento(p, "MaskEdBox_1_TextChanged", p.MaskEdBox_1, EventArgs.Empty)
         Return p
-    End Function
-
-    Private Function Colonne(ByVal p As HYPERCHILL_40.frmPrincipale) As List(Of String)
-        Return p.ChillerGridOutput.Columns.Cast(Of DataGridViewColumn).Skip(2).Select(Function(c) c.HeaderText).ToList
     End Function
 
     Private Function Scarti(ByVal p As HYPERCHILL_40.frmPrincipale) As List(Of Double)
@@ -29,7 +21,7 @@ Public Class AutomaticoTests
         Dim p = Automatico("20")
         Go(p)
 
-        Assert.Equal(3, Colonne(p).Count)
+        Assert.Equal(3, Intestazioni(p).Count)
         Dim scarto = Scarti(p)
         Assert.All(scarto, Sub(s) Assert.InRange(s, -0.5, 0.5))
         Assert.Equal(scarto.OrderBy(Function(s) Math.Abs(s)), scarto)
@@ -43,7 +35,7 @@ Public Class AutomaticoTests
         p.txtChillerInOutput.Text = "2"
         Go(p)
 
-        Dim modelli = Colonne(p)
+        Dim modelli = Intestazioni(p)
         Assert.Equal(2, modelli.Count)
         Assert.Equal(modelli.OrderBy(Function(m) m), modelli)
     End Sub
@@ -63,7 +55,7 @@ Public Class AutomaticoTests
         Dim p = Automatico("60", condensazione, hz60)
         Go(p)
         Assert.Equal(famiglie, String.Join(" ", Famiglie))
-        Assert.Equal(3, Colonne(p).Count)
+        Assert.Equal(3, Intestazioni(p).Count)
     End Sub
 
     <Fact>
@@ -73,7 +65,7 @@ Public Class AutomaticoTests
         Go(p)
         ' The ICEPW rows allow -10 °C at the least, the ICE and HLS rows -20 °C.
         Assert.Equal("HLS ICE", String.Join(" ", Famiglie))
-        Assert.Equal(3, Colonne(p).Count)
+        Assert.Equal(3, Intestazioni(p).Count)
     End Sub
 
     <Fact>
@@ -83,7 +75,7 @@ Public Class AutomaticoTests
         p.MaskEdBox_13.Text = "0"
         Go(p)
         Assert.Contains(LL(62), Risposte.Testi.Single)
-        Assert.Empty(Colonne(p))
+        Assert.Empty(Intestazioni(p))
     End Sub
 
     <Fact>

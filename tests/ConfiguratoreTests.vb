@@ -4,9 +4,9 @@ Public Class ConfiguratoreTests
     Inherits ProvaForm
 
     ' Rates the model and clicks its P/N cell; the configurator is handed to the check.
-    Private Sub Configura(ByVal famiglia As String, ByVal modello As String, ByVal verifica As Action(Of HYPERCHILL_40.Frm_PartNumber), Optional ByVal hz60 As Boolean = False, Optional ByVal uscita As String = "15", Optional ByVal acqua As Boolean = False)
+    Private Sub Configura(ByVal famiglia As String, ByVal modello As String, ByVal verifica As Action(Of HYPERCHILL_40.Frm_PartNumber), Optional ByVal hz60 As Boolean = False, Optional ByVal uscita As String = "15", Optional ByVal condensazione As String = "A")
         Dim p = ApriPrincipale()
-        Scegli(p, If(famiglia = "ICEPW", p.RB_Icep, If(famiglia = "PCW", p.RB_PCW, p.RB_Ice)), If(acqua, p.OptCondensazioneAcqua, p.optVentilatoriAssiali), modello, hz60)
+        Scegli(p, Radio(p, famiglia), Radio(p, condensazione), modello, hz60)
         p.MaskEdBox_3.Text = CDbl(uscita) + 5
         p.MaskEdBox_6.Text = uscita
         Go(p)
@@ -49,12 +49,12 @@ Public Class ConfiguratoreTests
     ' The rules the part number rests on: the 50/60 Hz options, the condensing type, glycol at
     ' 0 °C outlet water and below.
     <Theory>
-    <InlineData("ICE", "ICE 090", False, "15", False, "P/N: ICE090A451P30STSSN")>
-    <InlineData("PCW", "PCW110", True, "15", False, "P/N: PCW110A461P30STSSN")>
-    <InlineData("ICE", "ICE 090", False, "15", True, "P/N: ICE090W451P30STSSN")>
-    <InlineData("ICEPW", "ICEP 010 - W", False, "0", False, "P/N: ICEP010-WA45P3TE0BG00")>
-    Public Sub LeRegoleDelleOpzioni(ByVal famiglia As String, ByVal modello As String, ByVal hz60 As Boolean, ByVal uscita As String, ByVal acqua As Boolean, ByVal atteso As String)
-        Configura(famiglia, modello, Sub(f) Assert.Equal(atteso, f.lblPartNumber.Text), hz60, uscita, acqua)
+    <InlineData("ICE", "ICE 090", False, "15", "A", "P/N: ICE090A451P30STSSN")>
+    <InlineData("PCW", "PCW110", True, "15", "A", "P/N: PCW110A461P30STSSN")>
+    <InlineData("ICE", "ICE 090", False, "15", "W", "P/N: ICE090W451P30STSSN")>
+    <InlineData("ICEPW", "ICEP 010 - W", False, "0", "A", "P/N: ICEP010-WA45P3TE0BG00")>
+    Public Sub LeRegoleDelleOpzioni(ByVal famiglia As String, ByVal modello As String, ByVal hz60 As Boolean, ByVal uscita As String, ByVal condensazione As String, ByVal atteso As String)
+        Configura(famiglia, modello, Sub(f) Assert.Equal(atteso, f.lblPartNumber.Text), hz60, uscita, condensazione)
     End Sub
 
     <Fact>

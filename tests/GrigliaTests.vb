@@ -18,11 +18,11 @@ Public Class GrigliaTests
         Dim p = TreColonne()
         Evento(p, "btnCancella_Click", p.btnCancella, EventArgs.Empty)
         Assert.Equal("No items unselected", Risposte.Testi.Single)
-        Assert.Equal("ICEP 002 - W,ICEP 003 - W,ICEP 005 - W", Intestazioni(p))
+        Assert.Equal({"ICEP 002 - W", "ICEP 003 - W", "ICEP 005 - W"}, Intestazioni(p))
 
         p.ChillerGridOutput.Rows(25).Cells(3).Value = False
         Evento(p, "btnCancella_Click", p.btnCancella, EventArgs.Empty)
-        Assert.Equal("ICEP 002 - W,ICEP 005 - W", Intestazioni(p))
+        Assert.Equal({"ICEP 002 - W", "ICEP 005 - W"}, Intestazioni(p))
     End Sub
 
     <Fact>
@@ -30,7 +30,7 @@ Public Class GrigliaTests
         Dim p = TreColonne()
         Evento(p, "ToolStripMenuItem5_Click", p.ToolStripMenuItem5, EventArgs.Empty)
         Assert.Equal("delete all items?", Risposte.Testi.Single)
-        Assert.Equal("", Intestazioni(p))
+        Assert.Empty(Intestazioni(p))
     End Sub
 
     <Fact>
@@ -61,7 +61,7 @@ Public Class GrigliaTests
 
         Scegli(p, p.RB_Ice, p.optVentilatoriAssiali, "ICE 039")
         Go(p)
-        Assert.Equal("ICE 039", Intestazioni(p))
+        Assert.Equal({"ICE 039"}, Intestazioni(p))
     End Sub
 
     <Fact>
@@ -75,6 +75,6 @@ Public Class GrigliaTests
         Dim nuovo = Moduli.frmPrincipale
         Scegli(nuovo, nuovo.RB_Icep, nuovo.optVentilatoriAssiali, "ICEP 007 - W")
         Go(nuovo)
-        Assert.Equal("ICEP 007 - W", Intestazioni(nuovo))
+        Assert.Equal({"ICEP 007 - W"}, Intestazioni(nuovo))
     End Sub
 End Class

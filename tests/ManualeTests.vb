@@ -11,10 +11,7 @@ Public Class ManualeTests
     <InlineData("PCW", "A", "PCW080", True)>
     Public Sub GoValutaIlModelloScelto(ByVal famiglia As String, ByVal condensazione As String, ByVal modello As String, ByVal hz60 As Boolean)
         Dim p = ApriPrincipale()
-        Dim radio = New Dictionary(Of String, RadioButton) From {
-            {"ICEPW", p.RB_Icep}, {"ICE", p.RB_Ice}, {"HLS", p.RB_HLS}, {"PCW", p.RB_PCW},
-            {"A", p.optVentilatoriAssiali}, {"C", p.optVentilatoriCentrifughi}, {"W", p.OptCondensazioneAcqua}}
-        Scegli(p, radio(famiglia), radio(condensazione), modello, hz60)
+        Scegli(p, Radio(p, famiglia), Radio(p, condensazione), modello, hz60)
         Go(p)
 
         Assert.Equal(3, p.ChillerGridOutput.ColumnCount)
@@ -36,7 +33,7 @@ Public Class ManualeTests
         Scegli(p, p.RB_Icep, p.optVentilatoriAssiali, "ICEP 005 - W")
         Go(p)
 
-        Assert.Equal({"ICE 029", "ICE 029", "ICEP 005 - W"}, p.ChillerGridOutput.Columns.Cast(Of DataGridViewColumn).Skip(2).Select(Function(c) c.HeaderText))
+        Assert.Equal({"ICE 029", "ICE 029", "ICEP 005 - W"}, Intestazioni(p))
         Assert.Equal("7,0", Cella(p, 7, 3))
         Assert.True(CDbl(Cella(p, 0, 3)) < CDbl(Cella(p, 0, 2)))
     End Sub

@@ -114,6 +114,13 @@ Module Selezione
         p.cmbChiller.SelectedIndex = Modelli(p).IndexOf(modello)
     End Sub
 
+    ''' <summary>The radio button of a family (ICEPW, ICE, HLS, PCW) or condensing type (A, C, W).</summary>
+    Function Radio(ByVal p As HYPERCHILL_40.frmPrincipale, ByVal codice As String) As RadioButton
+        Return New Dictionary(Of String, RadioButton) From {
+            {"ICEPW", p.RB_Icep}, {"ICE", p.RB_Ice}, {"HLS", p.RB_HLS}, {"PCW", p.RB_PCW},
+            {"A", p.optVentilatoriAssiali}, {"C", p.optVentilatoriCentrifughi}, {"W", p.OptCondensazioneAcqua}}(codice)
+    End Function
+
     Function Modelli(ByVal p As HYPERCHILL_40.frmPrincipale) As List(Of String)
         Return p.cmbChiller.Items.Cast(Of Object).Select(Function(r) CStr(r("Modello"))).ToList
     End Function
@@ -140,8 +147,9 @@ Module Risultati
         Return p
     End Function
 
-    Function Intestazioni(ByVal p As HYPERCHILL_40.frmPrincipale) As String
-        Return String.Join(",", p.ChillerGridOutput.Columns.Cast(Of DataGridViewColumn).Skip(2).Select(Function(c) c.HeaderText))
+    ''' <summary>The models heading the result columns.</summary>
+    Function Intestazioni(ByVal p As HYPERCHILL_40.frmPrincipale) As List(Of String)
+        Return p.ChillerGridOutput.Columns.Cast(Of DataGridViewColumn).Skip(2).Select(Function(c) c.HeaderText).ToList
     End Function
 
     Function Spunte(ByVal p As HYPERCHILL_40.frmPrincipale) As String

@@ -119,7 +119,7 @@ Partial Public Class frmPrincipale
 
                 .Rows(18).Cells(n).Value = Format((ch.TempAcquaIngressoCondensatore) / 1, "##0.0")
                 .Rows(19).Cells(n).Value = Format((ch.TempCondensazione) / 1, "##0.0")
-                .Rows(20).Cells(n).Value = Format((ch.PortataAcquaAlCondensatore_m3_h) / 1, "##0.0")
+                .Rows(20).Cells(n).Value = Format((ch.PortataAcquaAlCondensatore_m3_h) / 1000, "##0.0")
                 .Rows(21).Cells(n).Value = Format((ch.PerditeDiCaricoAlCondensatore) / 1, "##0.0")
                 .Rows(22).Cells(n).Value = Format((ch.FoulingFactor) / 1, "##0.00000")
                 .Rows(23).Cells(n).Value = Format((ch.TempAcquaUscitaCondensatore) / 1, "##0.0")

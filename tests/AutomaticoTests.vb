@@ -59,6 +59,16 @@ Public Class AutomaticoTests
     End Sub
 
     <Fact>
+    Public Sub ConCondensazioneAdAcquaLaPortataAlCondensatoreEInM3h()
+        Dim p = Automatico("20", "W")
+        p.txtChillerInOutput.Text = "1"
+        Go(p)
+        ' The 28 kW unit rejects about 33 kW over 6,8 K, as the manual rating gives.
+        Assert.Equal("28,0", Cella(p, 0))
+        Assert.Equal(4.2, CDbl(Cella(p, 20)), 0.1)
+    End Sub
+
+    <Fact>
     Public Sub IlLimiteDelModelloScartaChiNonRegge()
         Dim p = Automatico("20")
         p.MaskEdBox_13.Text = "-15"

@@ -329,7 +329,7 @@ Partial Public Class Frm_PartNumber
 
                     Dim ctrl As Object = Controls.Find(o_.Item("NomeControllo"), True)
                     Dim ctrlName As String = ctrl(0).Name
-                    ctrl(0).text = tbl1.Item(MyLingua).ToString.Replace("||", vbLf & vbCr)
+                    ctrl(0).text = tbl1.Item(MyLingua).ToString.Replace("||", vbCrLf)
                 Catch ex As Exception
 
                 End Try

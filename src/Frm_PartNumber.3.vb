@@ -8,9 +8,9 @@ Partial Public Class Frm_PartNumber
 
     Private Sub btnExport_Click(sender As System.Object, e As System.EventArgs) Handles btnExport.Click
 
-        ' Any failing statement is skipped and the next one runs, so a failed Excel call does not
-        ' stop the export or raise an error here.
-        On Error Resume Next
+        ' A failing statement stops the export and jumps to the handler at the end, which tells
+        ' the user what went wrong.
+        On Error GoTo ExportError
 
         Dim sfd As New SaveFileDialog()
         Dim saveFile As String = ""
@@ -32,6 +32,7 @@ Partial Public Class Frm_PartNumber
 
 
         Else
+            sfd.Dispose()
             Exit Sub
         End If
 
@@ -252,6 +253,10 @@ Partial Public Class Frm_PartNumber
 
         excelSheet = Nothing
         excelBook = Nothing
+        Exit Sub
+
+ExportError:
+        MessageBox.Show(Err.Description, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
 
     End Sub
 

@@ -73,6 +73,10 @@ Public Class ConfiguratoreTests
         IO.File.Delete("SeldelioLanrotec_Hyperchill_Configurator.pdf")
         Configura("ICE", "ICE 090", Sub(f)
                                         f.cmdStampa.PerformClick()
+                                        ' A file that cannot be written is reported.
+                                        Risposte.Salva = "/proc/configurazione.xlsx"
+                                        f.btnExport.PerformClick()
+                                        Assert.Contains(Risposte.Testi, Function(t) t.Contains(Risposte.Salva))
                                         Risposte.Salva = file
                                         f.btnExport.PerformClick()
                                         f.cmdChiudi.PerformClick()

@@ -147,8 +147,8 @@ salta3:
 
         End If
         ' The final check can show the no-effect message. It does so only when FineCalcolo is True
-        ' and AUTOMATICO is 0.
-        ControlloConvergenza()
+        ' and AUTOMATICO is 0. ICEP and ICEPW skip it, as above, since their errors are not computed.
+        ControlloConvergenza(SALTA:=(MYCHILLER.Gamma = "ICEP" Or MYCHILLER.Gamma = "ICEPW"))
     End Sub
 
     Sub CALCOLAICEP(ByVal INDICE As Integer, ByVal family As String, Optional ByVal freq60 As Boolean = False)

@@ -121,7 +121,7 @@ Module FunzioniPerAlgoritmi
             PA(5) = -0.4695431
             PA(6) = 2.15736041
             PA(7) = -0.0172588
-            PA(8) = -0.0634518
+            PA(8) = -0.00634518
             PA(9) = 0.00005076
 
         Case 9
@@ -291,7 +291,7 @@ Module FunzioniPerAlgoritmi
             PA(5) = -0.14045455
             PA(6) = 0.73190909
             PA(7) = -0.02292727
-            PA(8) = -0.0226364
+            PA(8) = -0.00226364
             PA(9) = 0.00007091
 
         Case 20
@@ -891,6 +891,7 @@ Module FunzioniPerAlgoritmi
             PA(6) = 4.133858267
             PA(7) = -0.05511811
             PA(8) = -0.023622047
+            PA(9) = 0.00031496062
 
         Case 54
             Compressore = "COPELAND D4SA2000"
@@ -1088,7 +1089,7 @@ Module FunzioniPerAlgoritmi
             PR(3) = 15.70993062
             PR(4) = -107.943409
             PR(5) = -0.447333044
-            PR(6) = -0.109507806
+            PR(6) = -5.613779
             PR(7) = -0.109507806
             PR(8) = -0.02326431
             PR(9) = -0.000453816
@@ -1300,7 +1301,7 @@ Module FunzioniPerAlgoritmi
     ''' The parameters have no As clause, so they are Object and the arithmetic is late-bound; this
     ''' needs Option Strict Off. Besides its outputs, the call also overwrites the module field NN.
     ''' </summary>
-    Public Sub ENTALPIA(ByVal T, ByVal P, ByVal U, ByVal g, ByVal W)
+    Public Sub ENTALPIA(ByVal T, ByVal P, ByVal U, ByRef g, ByRef W)
 
         ' In VB.NET one As clause applies to every name in the list, so both Temp and Temp1 are
         ' Double.

@@ -1171,10 +1171,10 @@ Module HLS
                     ElseIf Units = "UK" Then
                         ' Metric values converted: 750 mm / 25.4 = 29.53 in, and 90 kg × 2.2046 =
                         ' 198.4 lb.
-                        .Larghezza = CDbl("29.53")
-                        .Altezza = CDbl("31.49")
-                        .Profondità = CDbl("20.86")
-                        .Peso = CDbl("198.4")
+                        .Larghezza = Val("29.53")
+                        .Altezza = Val("31.49")
+                        .Profondità = Val("20.86")
+                        .Peso = Val("198.4")
                     End If
                     .NumeroDiVentilatori = 1
                     .AttacchiAcqua = " 3/4'' "
@@ -1189,10 +1189,10 @@ Module HLS
                         .Profondità = CDbl("530")
                         .Peso = CDbl("110")
                     ElseIf Units = "UK" Then
-                        .Larghezza = CDbl("29.53")
-                        .Altezza = CDbl("31.49")
-                        .Profondità = CDbl("20.86")
-                        .Peso = CDbl("242.5")
+                        .Larghezza = Val("29.53")
+                        .Altezza = Val("31.49")
+                        .Profondità = Val("20.86")
+                        .Peso = Val("242.5")
                     End If
                     .NumeroDiVentilatori = 1
                     .AttacchiAcqua = " 3/4'' "
@@ -1206,10 +1206,10 @@ Module HLS
                         .Profondità = CDbl("980")
                         .Peso = CDbl("146")
                     ElseIf Units = "UK" Then
-                        .Larghezza = CDbl("21.65")
-                        .Altezza = CDbl("58.19")
-                        .Profondità = CDbl("38.58")
-                        .Peso = CDbl("321.9")
+                        .Larghezza = Val("21.65")
+                        .Altezza = Val("58.19")
+                        .Profondità = Val("38.58")
+                        .Peso = Val("321.9")
                     End If
                     .NumeroDiVentilatori = 1
                     .AttacchiAcqua = " 3/4'' "
@@ -1228,10 +1228,10 @@ Module HLS
                     ' Two separate Ifs act like ElseIf here, because Units can equal only one of
                     ' the two strings.
                     If Units = "UK" Then
-                        .Profondità = CDbl("38.58")
-                        .Larghezza = CDbl("21.65")
-                        .Altezza = CDbl("58.19")
-                        .Peso = CDbl("343.9")
+                        .Profondità = Val("38.58")
+                        .Larghezza = Val("21.65")
+                        .Altezza = Val("58.19")
+                        .Peso = Val("343.9")
                     End If
                     .NumeroDiVentilatori = 1
                     .AttacchiAcqua = " 3/4'' "
@@ -1246,9 +1246,9 @@ Module HLS
                         .Peso = CDbl("259")
                     End If
                     If Units = "UK" Then
-                        .Profondità = CDbl("64.96")
-                        .Larghezza = CDbl("29.92")
-                        .Altezza = CDbl("53.46")
+                        .Profondità = Val("64.96")
+                        .Larghezza = Val("29.92")
+                        .Altezza = Val("53.46")
                         .Peso = CDbl("571")
                     End If
                     .NumeroDiVentilatori = 1
@@ -1265,10 +1265,10 @@ Module HLS
                         .Peso = CDbl("321")
                     End If
                     If Units = "UK" Then
-                        .Profondità = CDbl("64.96")
-                        .Larghezza = CDbl("29.92")
-                        .Altezza = CDbl("53.46")
-                        .Peso = CDbl("707.7")
+                        .Profondità = Val("64.96")
+                        .Larghezza = Val("29.92")
+                        .Altezza = Val("53.46")
+                        .Peso = Val("707.7")
                     End If
                     .NumeroDiVentilatori = 1
                     .AttacchiAcqua = " 1''"
@@ -1284,9 +1284,9 @@ Module HLS
                         .Peso = CDbl("355")
                     End If
                     If Units = "UK" Then
-                        .Profondità = CDbl("64.96")
-                        .Larghezza = CDbl("29.9")
-                        .Altezza = CDbl("53.46")
+                        .Profondità = Val("64.96")
+                        .Larghezza = Val("29.9")
+                        .Altezza = Val("53.46")
 
                         .Peso = CDbl("782")
                     End If
@@ -1304,11 +1304,11 @@ Module HLS
                         .Peso = CDbl("375")
                     End If
                     If Units = "UK" Then
-                        .Profondità = CDbl("64.96")
-                        .Larghezza = CDbl("29.9")
-                        .Altezza = CDbl("53.46")
+                        .Profondità = Val("64.96")
+                        .Larghezza = Val("29.9")
+                        .Altezza = Val("53.46")
 
-                        .Peso = CDbl("707.7")
+                        .Peso = Val("826.7")
                     End If
                     .NumeroDiVentilatori = 2
                     .AttacchiAcqua = " 1'' 1/4 "
@@ -1324,9 +1324,9 @@ Module HLS
                         .Peso = CDbl("500")
                     End If
                     If Units = "UK" Then
-                        .Profondità = CDbl("86.6")
-                        .Larghezza = CDbl("29.92")
-                        .Altezza = CDbl("53.46")
+                        .Profondità = Val("86.6")
+                        .Larghezza = Val("29.92")
+                        .Altezza = Val("53.46")
 
                         .Peso = CDbl("1102")
                     End If
@@ -1344,11 +1344,11 @@ Module HLS
                         .Peso = CDbl("800")
                     End If
                     If Units = "UK" Then
-                        .Profondità = CDbl("86.6")
-                        .Larghezza = CDbl("35.35")
-                        .Altezza = CDbl("76.93")
+                        .Profondità = Val("86.6")
+                        .Larghezza = Val("35.35")
+                        .Altezza = Val("76.93")
 
-                        .Peso = CDbl("1763.7")
+                        .Peso = Val("1763.7")
                     End If
                     .NumeroDiVentilatori = 3
                     .AttacchiAcqua = " 2'' "
@@ -1364,11 +1364,11 @@ Module HLS
                         .Peso = CDbl("900")
                     End If
                     If Units = "UK" Then
-                        .Profondità = CDbl("86.6")
-                        .Larghezza = CDbl("35.35")
-                        .Altezza = CDbl("76.93")
+                        .Profondità = Val("86.6")
+                        .Larghezza = Val("35.35")
+                        .Altezza = Val("76.93")
 
-                        .Peso = CDbl("1984.2")
+                        .Peso = Val("1984.2")
                     End If
                     .NumeroDiVentilatori = 3
                     .AttacchiAcqua = " 2'' "
@@ -1384,11 +1384,11 @@ Module HLS
                         .Peso = CDbl("1000")
                     End If
                     If Units = "UK" Then
-                        .Profondità = CDbl("86.6")
-                        .Larghezza = CDbl("35.35")
-                        .Altezza = CDbl("76.93")
+                        .Profondità = Val("86.6")
+                        .Larghezza = Val("35.35")
+                        .Altezza = Val("76.93")
 
-                        .Peso = CDbl("2204.6")
+                        .Peso = Val("2204.6")
                     End If
                     .NumeroDiVentilatori = 3
                     .AttacchiAcqua = " 2'' "

@@ -68,12 +68,13 @@ Partial Module ICE
             Reynolds_idraulico = Reynolds(Velocità_acqua_m_s, Deq_idraulico_lato_acqua_m, Ro_densità_acqua_kg_m3, mu_viscosità_dinamica_H2O_a_20C_kg_m_s)
             Reynolds_termodinamico = Reynolds(Velocità_acqua_m_s, Deq_termodinamico_lato_acqua_m, Ro_densità_acqua_kg_m3, mu_viscosità_dinamica_H2O_a_20C_kg_m_s)
             NumeroPrandtl = Prandtl(cp_acqua_j_kg_C, mu_viscosità_dinamica_H2O_a_20C_kg_m_s, lambda_conduttività_acqua_a_20C_W_m_K)
-            ' This is the Dittus-Boelter correlation, with the 0.4 exponent used for a heated
+            ' This is the Dittus-Boelter correlation, with the 0.3 exponent used for a cooled
             ' fluid.
-            NumeroNusselt = 0.023 * (Reynolds_termodinamico ^ 0.8) * (NumeroPrandtl ^ 0.4)
+            NumeroNusselt = 0.023 * (Reynolds_termodinamico ^ 0.8) * (NumeroPrandtl ^ 0.3)
             ' This is a log-mean difference. Both end differences must be positive and unequal, or
-            ' Log fails or the division gives NaN. Only the other two geometries clamp
+            ' Log fails or the division gives NaN. All three geometries clamp
             ' Temp_Evap_IN_C first.
+            If Temp_Evap_IN_C >= Temp_usc_acqua_evap_C Then Temp_Evap_IN_C = Temp_usc_acqua_evap_C - 1
             DTML_C = (Temp_ingr_acqua_evap_C - Temp_Dew_aspiraz_compress_C - (Temp_usc_acqua_evap_C - Temp_Evap_IN_C)) / Log((Temp_ingr_acqua_evap_C - Temp_Dew_aspiraz_compress_C) / (Temp_usc_acqua_evap_C - Temp_Evap_IN_C))
             Alfa_coefficiente_di_scambio_H2O_W_m2_K = NumeroNusselt * lambda_conduttività_acqua_a_20C_W_m_K / Deq_termodinamico_lato_acqua_m
             ' The 1.163 converts kcal/h m2 °C to W/m2 K.

@@ -39,13 +39,12 @@ Partial Module ICE
                     ElseIf Units = "UK" Then
                         ' The "UK" figures are the "IT" ones in inches and pounds. For example,
                         ' 750 mm / 25.4 = 29.53 in, 800 / 25.4 = 31.49 in, 530 / 25.4 = 20.86 in
-                        ' and 105 kg × 2.2046 = 231.5 lb. CDbl reads these strings with the
-                        ' current culture, so the decimal values rely on "." being that culture's
-                        ' decimal separator.
-                        .Larghezza = CDbl("29.53")
-                        .Altezza = CDbl("31.49")
-                        .Profondità = CDbl("20.86")
-                        .Peso = CDbl("231.5")
+                        ' and 105 kg × 2.2046 = 231.5 lb. Val reads these strings with "." as
+                        ' the decimal separator, whatever the current culture.
+                        .Larghezza = Val("29.53")
+                        .Altezza = Val("31.49")
+                        .Profondità = Val("20.86")
+                        .Peso = Val("231.5")
                     End If
                     .NumeroDiVentilatori = 1
                     ' The inch mark is two apostrophes inside the string. The leading and trailing
@@ -66,10 +65,10 @@ Partial Module ICE
                         .Profondità = CDbl("530")
                         .Peso = CDbl("110")
                     ElseIf Units = "UK" Then
-                        .Larghezza = CDbl("29.53")
-                        .Altezza = CDbl("31.49")
-                        .Profondità = CDbl("20.86")
-                        .Peso = CDbl("242.5")
+                        .Larghezza = Val("29.53")
+                        .Altezza = Val("31.49")
+                        .Profondità = Val("20.86")
+                        .Peso = Val("242.5")
                     End If
                     .NumeroDiVentilatori = 1
                     .AttacchiAcqua = " 1'' "
@@ -87,11 +86,11 @@ Partial Module ICE
                         .Profondità = CDbl("980")
                         .Peso = CDbl("170")
                     ElseIf Units = "UK" Then
-                        .Larghezza = CDbl("21.02")
-                        .Altezza = CDbl("48.35")
-                        .Profondità = CDbl("38.58")
+                        .Larghezza = Val("21.02")
+                        .Altezza = Val("48.35")
+                        .Profondità = Val("38.58")
                         ' 170 kg × 2.2046 = 374.78 lb; the depth is 980 mm / 25.4 = 38.58 in.
-                        .Peso = CDbl("374.78")
+                        .Peso = Val("374.78")
                     End If
                     .NumeroDiVentilatori = 1
                     .AttacchiAcqua = " 1'' "
@@ -109,10 +108,10 @@ Partial Module ICE
                         .Profondità = CDbl("980")
                         .Peso = CDbl("180")
                     ElseIf Units = "UK" Then
-                        .Larghezza = CDbl("21.02")
-                        .Altezza = CDbl("48.35")
-                        .Profondità = CDbl("38.58")
-                        .Peso = CDbl("396.83")
+                        .Larghezza = Val("21.02")
+                        .Altezza = Val("48.35")
+                        .Profondità = Val("38.58")
+                        .Peso = Val("396.83")
                     End If
                     .NumeroDiVentilatori = 1
                     .AttacchiAcqua = " 1'' "
@@ -134,10 +133,10 @@ Partial Module ICE
                         .Peso = CDbl("250")
                     End If
                     If Units = "UK" Then
-                        .Profondità = CDbl("44.17")
-                        .Larghezza = CDbl("28.74")
-                        .Altezza = CDbl("53.46")
-                        .Peso = CDbl("551.1")
+                        .Profondità = Val("44.17")
+                        .Larghezza = Val("28.74")
+                        .Altezza = Val("53.46")
+                        .Peso = Val("551.1")
                     End If
                     .NumeroDiVentilatori = 1
                     .AttacchiAcqua = " 1'' 1/4 "
@@ -156,10 +155,10 @@ Partial Module ICE
                         .Peso = CDbl("270")
                     End If
                     If Units = "UK" Then
-                        .Profondità = CDbl("44.17")
-                        .Larghezza = CDbl("28.74")
-                        .Altezza = CDbl("53.46")
-                        .Peso = CDbl("595.2")
+                        .Profondità = Val("44.17")
+                        .Larghezza = Val("28.74")
+                        .Altezza = Val("53.46")
+                        .Peso = Val("595.2")
                     End If
                     .NumeroDiVentilatori = 1
                     .AttacchiAcqua = " 1'' 1/4 "
@@ -180,10 +179,10 @@ Partial Module ICE
                         .Peso = CDbl("250")
                     End If
                     If Units = "UK" Then
-                        .Profondità = CDbl("47.5")
-                        .Larghezza = CDbl("29.7")
-                        .Altezza = CDbl("55.3")
-                        .Peso = CDbl("551.1")
+                        .Profondità = Val("47.5")
+                        .Larghezza = Val("29.7")
+                        .Altezza = Val("55.3")
+                        .Peso = Val("551.1")
                     End If
                     .NumeroDiVentilatori = 1
                     .AttacchiAcqua = " 1'' 1/2 "
@@ -202,9 +201,9 @@ Partial Module ICE
                         .Peso = CDbl("450")
                     End If
                     If Units = "UK" Then
-                        .Profondità = CDbl("77.0")
-                        .Larghezza = CDbl("33.7")
-                        .Altezza = CDbl("66.1")
+                        .Profondità = Val("77.0")
+                        .Larghezza = Val("33.7")
+                        .Altezza = Val("66.1")
                         .Peso = CDbl("992")
                     End If
                     .NumeroDiVentilatori = 2
@@ -224,9 +223,9 @@ Partial Module ICE
                         .Peso = CDbl("470")
                     End If
                     If Units = "UK" Then
-                        .Profondità = CDbl("77.0")
-                        .Larghezza = CDbl("33.7")
-                        .Altezza = CDbl("66.1")
+                        .Profondità = Val("77.0")
+                        .Larghezza = Val("33.7")
+                        .Altezza = Val("66.1")
                         .Peso = CDbl("1036")
                     End If
                     .NumeroDiVentilatori = 1
@@ -247,9 +246,9 @@ Partial Module ICE
                         .Peso = CDbl("510")
                     End If
                     If Units = "UK" Then
-                        .Profondità = CDbl("77.0")
-                        .Larghezza = CDbl("33.7")
-                        .Altezza = CDbl("66.1")
+                        .Profondità = Val("77.0")
+                        .Larghezza = Val("33.7")
+                        .Altezza = Val("66.1")
                         .Peso = CDbl("1124")
                     End If
                     .NumeroDiVentilatori = 3
@@ -270,10 +269,10 @@ Partial Module ICE
                         .Peso = CDbl("800")
                     End If
                     If Units = "UK" Then
-                        .Profondità = CDbl("86.6")
-                        .Larghezza = CDbl("35.35")
-                        .Altezza = CDbl("76.93")
-                        .Peso = CDbl("1763.7")
+                        .Profondità = Val("86.6")
+                        .Larghezza = Val("35.35")
+                        .Altezza = Val("76.93")
+                        .Peso = Val("1763.7")
                     End If
                     .NumeroDiVentilatori = 2
                     .AttacchiAcqua = " 2'' "
@@ -292,10 +291,10 @@ Partial Module ICE
                         .Peso = CDbl("900")
                     End If
                     If Units = "UK" Then
-                        .Profondità = CDbl("86.6")
-                        .Larghezza = CDbl("35.35")
-                        .Altezza = CDbl("76.93")
-                        .Peso = CDbl("1984.2")
+                        .Profondità = Val("86.6")
+                        .Larghezza = Val("35.35")
+                        .Altezza = Val("76.93")
+                        .Peso = Val("1984.2")
                     End If
                     .NumeroDiVentilatori = 3
                     .AttacchiAcqua = " 2'' "
@@ -315,10 +314,10 @@ Partial Module ICE
                         .Peso = CDbl("1000")
                     End If
                     If Units = "UK" Then
-                        .Profondità = CDbl("86.6")
-                        .Larghezza = CDbl("35.35")
-                        .Altezza = CDbl("76.93")
-                        .Peso = CDbl("2204.6")
+                        .Profondità = Val("86.6")
+                        .Larghezza = Val("35.35")
+                        .Altezza = Val("76.93")
+                        .Peso = Val("2204.6")
                     End If
                     .NumeroDiVentilatori = 3
                     .AttacchiAcqua = " 2'' "
@@ -337,9 +336,9 @@ Partial Module ICE
                         .Peso = CDbl("1500")
                     End If
                     If Units = "UK" Then
-                        .Profondità = CDbl("118.1")
-                        .Larghezza = CDbl("50.79")
-                        .Altezza = CDbl("89.45")
+                        .Profondità = Val("118.1")
+                        .Larghezza = Val("50.79")
+                        .Altezza = Val("89.45")
                         ' 1500 kg × 2.2046 = 3307 lb, and the depth is 3000 mm / 25.4 = 118.1 in.
                         .Peso = CDbl("3307")
                     End If
@@ -360,10 +359,10 @@ Partial Module ICE
                         .Peso = CDbl("1800")
                     End If
                     If Units = "UK" Then
-                        .Profondità = CDbl("118.1")
-                        .Larghezza = CDbl("50.79")
-                        .Altezza = CDbl("89.45")
-                        .Peso = CDbl("3968.3")
+                        .Profondità = Val("118.1")
+                        .Larghezza = Val("50.79")
+                        .Altezza = Val("89.45")
+                        .Peso = Val("3968.3")
                     End If
                     .NumeroDiVentilatori = 2
                     .AttacchiAcqua = " 2'' 1/2 "
@@ -383,9 +382,9 @@ Partial Module ICE
                         .Peso = CDbl("2100")
                     End If
                     If Units = "UK" Then
-                        .Profondità = CDbl("128.74")
-                        .Larghezza = CDbl("50.79")
-                        .Altezza = CDbl("89.45")
+                        .Profondità = Val("128.74")
+                        .Larghezza = Val("50.79")
+                        .Altezza = Val("89.45")
                         .Peso = CDbl("4630")
                     End If
                     .NumeroDiVentilatori = 3
@@ -403,9 +402,9 @@ Partial Module ICE
                         .Peso = CDbl("2900")
                     End If
                     If Units = "UK" Then
-                        .Profondità = CDbl("165.75")
-                        .Larghezza = CDbl("59.45")
-                        .Altezza = CDbl("88.11")
+                        .Profondità = Val("165.75")
+                        .Larghezza = Val("59.45")
+                        .Altezza = Val("88.11")
                         .Peso = CDbl("6394")
                     End If
                     .NumeroDiVentilatori = 3
@@ -421,9 +420,9 @@ Partial Module ICE
                         .Peso = CDbl("3100")
                     End If
                     If Units = "UK" Then
-                        .Profondità = CDbl("165.75")
-                        .Larghezza = CDbl("59.45")
-                        .Altezza = CDbl("88.11")
+                        .Profondità = Val("165.75")
+                        .Larghezza = Val("59.45")
+                        .Altezza = Val("88.11")
                         .Peso = CDbl("6834")
                     End If
                     .NumeroDiVentilatori = 3

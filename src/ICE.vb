@@ -684,7 +684,7 @@ Partial Module ICE
             ' The band ends overlap, and VB takes the first Case that matches. For example, 10
             ' falls in "5 To 10" and uses rows 6 and 5. The interpolation still returns row 5's
             ' value exactly, so boundary values give the tabulated figure either way.
-            Case -10 To -5
+            Case Is <= -5
                 bc_alto = 8
                 bc_basso = 7
 
@@ -713,7 +713,7 @@ Partial Module ICE
                 bc_alto = 3
                 bc_basso = 2
 
-            Case 25 To 30
+            Case Is >= 25
                 bc_alto = 2
                 bc_basso = 1
 

@@ -270,7 +270,7 @@ Module LimitiInput
                 MsgBox(lingue.LL(96) + " " & unitaT & ChrW(13) & lingue.LL(110), MsgBoxStyle.Exclamation, lingue.LL(48))
                 ControlloInput = False
 
-                If AIR = 1 Then myFrm.MaskEdBox_8.Focus()
+                myFrm.MaskEdBox_8.Focus()
             End If
 
             If TCC < TCC_min Then
@@ -281,7 +281,7 @@ Module LimitiInput
 
                 MsgBox(lingue.LL(97) + " " & unitaT & ChrW(13) & lingue.LL(110), MsgBoxStyle.Exclamation, lingue.LL(48))
                 ControlloInput = False
-                If AIR = 1 Then myFrm.MaskEdBox_8.Focus()
+                myFrm.MaskEdBox_8.Focus()
             Else
                 ' The gap is checked only when TCC is not below its minimum. Example: TAC 30, TCC
                 ' 38 gives 8 < 10 and fails.
@@ -292,7 +292,7 @@ Module LimitiInput
                     If UnitàTemperatura = "°F" Then unitaT = FormatNumber(Delta_TCC_TAC * 1.8) & "°F "
 
                     MsgBox(lingue.LL(98) & " " & unitaT & ChrW(13) & lingue.LL(110), MsgBoxStyle.Exclamation, "DELTA T")
-                    If AIR = 1 Then myFrm.MaskEdBox_8.Focus()
+                    myFrm.MaskEdBox_8.Focus()
                     ControlloInput = False
                 End If
             End If

@@ -181,6 +181,7 @@ Module Varie
             .frameTipoCondensazione.Enabled = True
             .frameSelezione.Enabled = True
             .frameFrequenza.Enabled = True
+            .frameTemperatura.Enabled = True
             .Combo1_7.Enabled = True
         End With
 

@@ -34,6 +34,10 @@ Partial Public Class frmPrincipale
         End With
         ' Excel is started only after the file name is confirmed, so cancelling never launches it.
         Dim app As Excel.Application = New Excel.Application
+        If app Is Nothing Then
+            MsgBox(Err.Description, MsgBoxStyle.Exclamation)
+            Return
+        End If
         Dim xlbook As Excel.Workbook = app.Workbooks.Add
         Dim xlwsheet As Excel.Worksheet = xlbook.Worksheets(1)
 
@@ -134,7 +138,13 @@ Partial Public Class frmPrincipale
         rng = Nothing
         ' FINE FORMATTAZIONE GENERALE
 
-        xlbook.SaveAs(nomeFileSalvato)
+        Err.Clear()
+        If nomeFileSalvato.EndsWith(".xls", StringComparison.OrdinalIgnoreCase) AndAlso Val(app.Version) >= 12 Then
+            xlbook.SaveAs(nomeFileSalvato, Excel.XlFileFormat.xlExcel8)
+        Else
+            xlbook.SaveAs(nomeFileSalvato)
+        End If
+        If Err.Number <> 0 Then MsgBox(Err.Description, MsgBoxStyle.Exclamation)
         ' The workbook is left open and Excel is handed to the user instead of being closed.
         app.Visible = True
         app.UserControl = True
@@ -257,6 +267,7 @@ Partial Public Class frmPrincipale
 
         Me.Cursor = Cursors.WaitCursor
         MyPartNumber.ShowDialog()
+        MyPartNumber.Dispose()
         Me.Cursor = Cursors.Default
 
     End Sub

@@ -3,9 +3,9 @@
 ' the program calls.
 '
 ' The cells keep the values written to them. Workbook.SaveAs(path) writes the cells of the
-' workbook's worksheet to that file as plain text, whatever its extension: one line for each row
-' from row 1 to the last used row (an unused row gives an empty line), and in each line the
-' cells from column 1 to the last used cell of that row, separated by tabs. Values are written
+' workbook's worksheet to that file as plain text, whatever its extension or file format: one line
+' for each row from row 1 to the last used row (an unused row gives an empty line), and in each line
+' the cells from column 1 to the last used cell of that row, separated by tabs. Values are written
 ' as given, converted with Convert.ToString (Nothing and DBNull give empty text), so a leading
 ' apostrophe stays and NumberFormat is not applied. Formatting values are only kept on the Range
 ' object they were set on; AutoFit, Visible and UserControl have no effect.
@@ -33,10 +33,16 @@ Namespace Microsoft.Office.Interop.Excel
         xlThick = 4
     End Enum
 
+    Public Enum XlFileFormat
+        xlExcel8 = 56
+    End Enum
+
     Public Class Application
         Public ReadOnly Property Workbooks As New Workbooks()
         Public Property Visible As Boolean
         Public Property UserControl As Boolean
+        ' The stand-in answers as a current Excel, which saves .xlsx unless told another format.
+        Public ReadOnly Property Version As String = "16.0"
     End Class
 
     Public Class Workbooks
@@ -57,7 +63,7 @@ Namespace Microsoft.Office.Interop.Excel
             End Get
         End Property
 
-        Public Sub SaveAs(Filename As String)
+        Public Sub SaveAs(Filename As String, Optional FileFormat As XlFileFormat = Nothing)
             File.WriteAllText(Filename, m_Sheet.ToText())
         End Sub
     End Class

@@ -36,6 +36,11 @@ Public Class UscitaTests
         Dim righe = File.ReadAllLines(Risposte.Salva)
         Assert.Equal({"CHILLER model", "Unit", "ICEP 002 - W", "ICEP 005 - W"}, righe(0).Split(vbTab))
         Assert.Equal({Cella(p, 0, 0), Cella(p, 0, 1), Cella(p, 0, 2), Cella(p, 0, 4)}, righe(1).Split(vbTab))
+
+        ' A file that cannot be written is reported.
+        Risposte.Salva = "/proc/griglia.xls"
+        Evento(p, "Button3_Click", p.btnXLS, EventArgs.Empty)
+        Assert.Contains(Risposte.Testi, Function(t) t.Contains(Risposte.Salva))
     End Sub
 
     <Fact>

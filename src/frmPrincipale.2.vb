@@ -302,7 +302,7 @@ Partial Public Class frmPrincipale
                     Dim NomeControllo As String = MyControls(0).Name
                     ' The translation column is chosen by MyLingua. "||" in the text becomes a
                     ' line break.
-                    MyControls(0).text = myRow(MyLingua).ToString.Replace("||", vbLf & vbCr)
+                    MyControls(0).text = myRow(MyLingua).ToString.Replace("||", vbCrLf)
                 Catch ex As Exception
                     Try
                         For Each oggetto As Object In ContextMenuStrip1.Items

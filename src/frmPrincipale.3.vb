@@ -377,11 +377,11 @@ Partial Public Class frmPrincipale
             If ModelloSelezionato = False Or (cmbChiller.Text = "(none)") Then MessageBox.Show("Please, select a model") : Exit Sub
         End If
 
-        'BLOCCO I CONTROLLI PER NON FAR CAMBIARE LA SELEZIONE
-        sblocca_selezioni(False)
-
         'VERIFICO SE I DATI INSERITI SONO NUMERICI
         If Not ControllaMaskedBox() Then Exit Sub
+
+        'BLOCCO I CONTROLLI PER NON FAR CAMBIARE LA SELEZIONE
+        sblocca_selezioni(False)
 
         UnitaMisura()
 

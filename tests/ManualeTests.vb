@@ -68,5 +68,7 @@ Public Class ManualeTests
         Go(p)
         Assert.Contains(If(messaggio = "", LL(71), messaggio), Risposte.Testi.First)
         Assert.Equal(2, p.ChillerGridOutput.ColumnCount)
+        ' A box to fill in leaves the unit, mode and condensing choices free.
+        If messaggio.StartsWith("Insert") Then Assert.True(p.optSelezioneAutomatica.Enabled)
     End Sub
 End Class

@@ -128,17 +128,19 @@ Partial Public Class frmPrincipale
         End If
         TCongelamento(NewChiller.PercentualeDiGlicole)
 
-        ' This runs whatever AUTOMATICO is, so it overrides a share set by hand. The first
-        ' TCongelamento call sees the old share, the second sees the new one.
-        If TOUTC <= 5 Then c1 = -2.6666666666666665 * TOUTC + 13.333333333333334
-        If TAMB < 0 Then c2 = -0.0367 * TAMB ^ 2 - 2.7333 * TAMB + 1.3334
+        ' This runs only when AUTOMATICO is 0, so an automatic selection keeps the share it was
+        ' selected with. The first TCongelamento call sees the old share, the second the new one.
+        If AUTOMATICO = 0 Then
+            If TOUTC <= 5 Then c1 = -2.6666666666666665 * TOUTC + 13.333333333333334
+            If TAMB < 0 Then c2 = -0.0367 * TAMB ^ 2 - 2.7333 * TAMB + 1.3334
 
-        If TAMB_minima < 0 And TAMB_minima < TAMB Then c2 = -0.0367 * TAMB_minima ^ 2 - 2.7333 * TAMB_minima + 1.3334
+            If TAMB_minima < 0 And TAMB_minima < TAMB Then c2 = -0.0367 * TAMB_minima ^ 2 - 2.7333 * TAMB_minima + 1.3334
 
-        If c1 > c2 Then
-            NewChiller.PercentualeDiGlicole = c1
-        Else
-            NewChiller.PercentualeDiGlicole = c2
+            If c1 > c2 Then
+                NewChiller.PercentualeDiGlicole = c1
+            Else
+                NewChiller.PercentualeDiGlicole = c2
+            End If
         End If
 
         If NewChiller.PercentualeDiGlicole Is Nothing Then
@@ -238,8 +240,7 @@ Partial Public Class frmPrincipale
 
         For i As Integer = 2 To ChillerGridOutput.Columns.Count - 1
             With ChillerGridOutput
-                ' A failed read is swallowed, so the four values keep those of the previous
-                ' column, or 0 for the first column.
+                ' A column whose values cannot be read is skipped and gets no marker.
                 Try
                     portnomx = .Rows(6).Cells(i).Value
                     potnomx = .Rows(7).Cells(i).Value
@@ -247,6 +248,7 @@ Partial Public Class frmPrincipale
                     tamb = .Rows(9).Cells(i).Value            ' temperatura ingresso acqua
 
                 Catch ex As Exception
+                    Continue For
                 End Try
 
                 ' Branches are tested in order and only the first match marks the column. A tamb

@@ -236,9 +236,9 @@ Partial Public Class frmPrincipale
                 .PrevalenzaPompa = CHILLER_SELEZIONATO(Selezione_Attuale).PrevalenzaPompa
                 .PressioneDiProgetto = CHILLER_SELEZIONATO(Selezione_Attuale).PressioneDiProgetto
 
-                ' The fan type is fixed in the copy whatever the source holds, and the centrifugal
-                ' fan flow is not copied.
-                .TipoDiVentilatore = "AXIAL"
+                ' The fan type and the centrifugal fan flow are copied from the source.
+                .TipoDiVentilatore = CHILLER_SELEZIONATO(Selezione_Attuale).TipoDiVentilatore
+                .PortataVentilatoreCentrifugo = CHILLER_SELEZIONATO(Selezione_Attuale).PortataVentilatoreCentrifugo
 
                 .AttacchiAcqua = CHILLER_SELEZIONATO(Selezione_Attuale).AttacchiAcqua
 

@@ -13,7 +13,7 @@ Partial Public Class frmPrincipale
 
         'DATE MEMORIZZATE
 
-        Static LL(0 To 4, 0 To 41)
+        Static LL(0 To 4, 0 To 42)
 
         Dim Offset_Temperatura_Max_Glycole As Double
 
@@ -134,7 +134,7 @@ Ripeti:
                 Else Alfa(g, 6) = lingue.NT_USED
 
                 Alfa(g, 7) = .TipoDiPompa : Alfa(g, 8) = .FluidoRaffreddamentoAlCondensatore : Alfa(g, 9) = .TemperaturaAmbiente : Alfa(g, 10) = FunzioniPerAlgoritmi.Pot_ass_compress_kW : Alfa(g, 11) = .PercentualeDiGlicole : Alfa(g, 12) = Potenza_Immessa : Alfa(g, 13) = Variabili_Pubbliche.Portata_Immessa
-                Alfa(g, 14) = .AlimentazioneElettrica : Alfa(g, 15) = Variabili_Pubbliche.Flow_m3_h : Alfa(g, 16) = Perdite : Alfa(g, 17) = .NumeroCompressori : Alfa(g, 18) = Clz : Alfa(g, 19) = TOUT
+                Alfa(g, 14) = .AlimentazioneElettrica : Alfa(g, 15) = Variabili_Pubbliche.Flow_m3_h : Alfa(g, 16) = Perdite : Alfa(g, 17) = .NumeroCompressori : Alfa(g, 18) = Clz_e : Alfa(g, 19) = TOUT
                 Alfa(g, 20) = .LivelloPressioneAcustica : Alfa(g, 21) = .NumeroCircuiti : Alfa(g, 22) = REFRIGERANTE : Alfa(g, 23) = .AlimentazioneElettrica
                 Alfa(g, 24) = .Peso : Alfa(g, 25) = .Altezza : Alfa(g, 26) = .Larghezza : Alfa(g, 27) = .Profondità
                 Alfa(g, 28) = .Gamma : Alfa(g, 29) = .AttacchiAcqua : Alfa(g, 30) = .CapacitàSerbatoio : Alfa(g, 31) = Variabili_Pubbliche.CENTRIFUGAL
@@ -191,7 +191,7 @@ Ripeti:
 
             ' Clears the scratch rows left by the previous SCALA call, because Static arrays are
             ' not reset on entry.
-            For INi_LL = 1 To 3 : D_LL(INi_LL) = 0 : For Iind_LL = 0 To 41 : LL(INi_LL, Iind_LL) = 0 : Next : Next INi_LL
+            For INi_LL = 1 To 3 : D_LL(INi_LL) = 0 : For Iind_LL = 0 To 42 : LL(INi_LL, Iind_LL) = 0 : Next : Next INi_LL
 
             For INi_LL = 1 To 3
 
@@ -207,7 +207,7 @@ Ripeti:
                 If g <> p Then
 
                     LLCC = LLCC + 1 : D_LL(LLCC) = DF_fin(g)
-                    For Iind_LL = 0 To 41 : LL(LLCC, Iind_LL) = Alfa(g, Iind_LL) : Next
+                    For Iind_LL = 0 To 42 : LL(LLCC, Iind_LL) = Alfa(g, Iind_LL) : Next
 
                 End If
             Next
@@ -216,7 +216,7 @@ Ripeti:
             ' Only rows 1 and 2 are copied back; row 3 is left for the candidate being scaled in.
             For INi_LL = 1 To 2
                 DF_fin(INi_LL) = D_LL(INi_LL)
-                For Iind_LL = 0 To 41 : Alfa(INi_LL, Iind_LL) = LL(INi_LL, Iind_LL) : Next
+                For Iind_LL = 0 To 42 : Alfa(INi_LL, Iind_LL) = LL(INi_LL, Iind_LL) : Next
             Next
             DF_fin(3) = DF(Iterazione)
             g = 3

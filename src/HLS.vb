@@ -1164,235 +1164,235 @@ Module HLS
                     ' V, and the others are three-phase.
                     If HERTZ50 = 1 Then .AlimentazioneElettrica = "230/1/50" Else .AlimentazioneElettrica = "230/1/60"
                     If Units = "IT" Then
-                        .Larghezza = CDbl("750")
-                        .Altezza = CDbl("800")
-                        .Profondità = CDbl("530")
-                        .Peso = CDbl("90")
+                        .Larghezza = 750
+                        .Altezza = 800
+                        .Profondità = 530
+                        .Peso = 90
                     ElseIf Units = "UK" Then
                         ' Metric values converted: 750 mm / 25.4 = 29.53 in, and 90 kg × 2.2046 =
                         ' 198.4 lb.
-                        .Larghezza = Val("29.53")
-                        .Altezza = Val("31.49")
-                        .Profondità = Val("20.86")
-                        .Peso = Val("198.4")
+                        .Larghezza = 29.53
+                        .Altezza = 31.49
+                        .Profondità = 20.86
+                        .Peso = 198.4
                     End If
                     .NumeroDiVentilatori = 1
                     .AttacchiAcqua = " 3/4'' "
                     ' The tank capacity is the same number in both unit systems.
-                    .CapacitàSerbatoio = CDbl("30")
+                    .CapacitàSerbatoio = 30
                     .ClasseProtezioneElettrica = "IP33"
                 Case 7
                     If HERTZ50 = 1 Then .AlimentazioneElettrica = "230/1/50" Else .AlimentazioneElettrica = "230/1/60"
                     If Units = "IT" Then
-                        .Larghezza = CDbl("750")
-                        .Altezza = CDbl("800")
-                        .Profondità = CDbl("530")
-                        .Peso = CDbl("110")
+                        .Larghezza = 750
+                        .Altezza = 800
+                        .Profondità = 530
+                        .Peso = 110
                     ElseIf Units = "UK" Then
-                        .Larghezza = Val("29.53")
-                        .Altezza = Val("31.49")
-                        .Profondità = Val("20.86")
-                        .Peso = Val("242.5")
+                        .Larghezza = 29.53
+                        .Altezza = 31.49
+                        .Profondità = 20.86
+                        .Peso = 242.5
                     End If
                     .NumeroDiVentilatori = 1
                     .AttacchiAcqua = " 3/4'' "
-                    .CapacitàSerbatoio = CDbl("30")
+                    .CapacitàSerbatoio = 30
                     .ClasseProtezioneElettrica = "IP33"
                 Case 10
                     If HERTZ50 = 1 Then .AlimentazioneElettrica = "400/3/50" Else .AlimentazioneElettrica = "460/3/60"
                     If Units = "IT" Then
-                        .Larghezza = CDbl("550")
-                        .Altezza = CDbl("1478")
-                        .Profondità = CDbl("980")
-                        .Peso = CDbl("146")
+                        .Larghezza = 550
+                        .Altezza = 1478
+                        .Profondità = 980
+                        .Peso = 146
                     ElseIf Units = "UK" Then
-                        .Larghezza = Val("21.65")
-                        .Altezza = Val("58.19")
-                        .Profondità = Val("38.58")
-                        .Peso = Val("321.9")
+                        .Larghezza = 21.65
+                        .Altezza = 58.19
+                        .Profondità = 38.58
+                        .Peso = 321.9
                     End If
                     .NumeroDiVentilatori = 1
                     .AttacchiAcqua = " 3/4'' "
-                    .CapacitàSerbatoio = CDbl("50")
+                    .CapacitàSerbatoio = 50
                     .ClasseProtezioneElettrica = "IP44"
                 Case 15
                     If HERTZ50 = 1 Then .AlimentazioneElettrica = "400/3/50" Else .AlimentazioneElettrica = "460/3/60"
                     If Units = "IT" Then
-                        .Profondità = CDbl("980")
+                        .Profondità = 980
 
-                        .Larghezza = CDbl("550")
-                        .Altezza = CDbl("1478")
+                        .Larghezza = 550
+                        .Altezza = 1478
 
-                        .Peso = CDbl("156")
+                        .Peso = 156
                     End If
                     ' Two separate Ifs act like ElseIf here, because Units can equal only one of
                     ' the two strings.
                     If Units = "UK" Then
-                        .Profondità = Val("38.58")
-                        .Larghezza = Val("21.65")
-                        .Altezza = Val("58.19")
-                        .Peso = Val("343.9")
+                        .Profondità = 38.58
+                        .Larghezza = 21.65
+                        .Altezza = 58.19
+                        .Peso = 343.9
                     End If
                     .NumeroDiVentilatori = 1
                     .AttacchiAcqua = " 3/4'' "
-                    .CapacitàSerbatoio = CDbl("50")
+                    .CapacitàSerbatoio = 50
                     .ClasseProtezioneElettrica = "IP44"
                 Case 22
                     If HERTZ50 = 1 Then .AlimentazioneElettrica = "400/3/50" Else .AlimentazioneElettrica = "460/3/60"
                     If Units = "IT" Then
-                        .Profondità = CDbl("1650")
-                        .Larghezza = CDbl("760")
-                        .Altezza = CDbl("1358")
-                        .Peso = CDbl("259")
+                        .Profondità = 1650
+                        .Larghezza = 760
+                        .Altezza = 1358
+                        .Peso = 259
                     End If
                     If Units = "UK" Then
-                        .Profondità = Val("64.96")
-                        .Larghezza = Val("29.92")
-                        .Altezza = Val("53.46")
-                        .Peso = CDbl("571")
+                        .Profondità = 64.96
+                        .Larghezza = 29.92
+                        .Altezza = 53.46
+                        .Peso = 571
                     End If
                     .NumeroDiVentilatori = 1
                     .AttacchiAcqua = " 1'' "
                     .ClasseProtezioneElettrica = "IP54"
-                    .CapacitàSerbatoio = CDbl("100")
+                    .CapacitàSerbatoio = 100
                 Case 29
                     If HERTZ50 = 1 Then .AlimentazioneElettrica = "400/3/50" Else .AlimentazioneElettrica = "460/3/60"
                     If Units = "IT" Then
-                        .Profondità = CDbl("1650")
-                        .Larghezza = CDbl("760")
-                        .Altezza = CDbl("1358")
+                        .Profondità = 1650
+                        .Larghezza = 760
+                        .Altezza = 1358
 
-                        .Peso = CDbl("321")
+                        .Peso = 321
                     End If
                     If Units = "UK" Then
-                        .Profondità = Val("64.96")
-                        .Larghezza = Val("29.92")
-                        .Altezza = Val("53.46")
-                        .Peso = Val("707.7")
+                        .Profondità = 64.96
+                        .Larghezza = 29.92
+                        .Altezza = 53.46
+                        .Peso = 707.7
                     End If
                     .NumeroDiVentilatori = 1
                     .AttacchiAcqua = " 1''"
-                    .CapacitàSerbatoio = CDbl("100")
+                    .CapacitàSerbatoio = 100
                     .ClasseProtezioneElettrica = "IP54"
                 Case 39
                     If HERTZ50 = 1 Then .AlimentazioneElettrica = "400/3/50" Else .AlimentazioneElettrica = "460/3/60"
                     If Units = "IT" Then
-                        .Profondità = CDbl("1650")
-                        .Larghezza = CDbl("760")
-                        .Altezza = CDbl("1358")
+                        .Profondità = 1650
+                        .Larghezza = 760
+                        .Altezza = 1358
 
-                        .Peso = CDbl("355")
+                        .Peso = 355
                     End If
                     If Units = "UK" Then
-                        .Profondità = Val("64.96")
-                        .Larghezza = Val("29.9")
-                        .Altezza = Val("53.46")
+                        .Profondità = 64.96
+                        .Larghezza = 29.9
+                        .Altezza = 53.46
 
-                        .Peso = CDbl("782")
+                        .Peso = 782
                     End If
                     .NumeroDiVentilatori = 2
                     .AttacchiAcqua = " 1'' 1/4 "
-                    .CapacitàSerbatoio = CDbl("100")
+                    .CapacitàSerbatoio = 100
                     .ClasseProtezioneElettrica = "IP54"
                 Case 46
                     If HERTZ50 = 1 Then .AlimentazioneElettrica = "400/3/50" Else .AlimentazioneElettrica = "460/3/60"
                     If Units = "IT" Then
-                        .Profondità = CDbl("1650")
-                        .Larghezza = CDbl("760")
-                        .Altezza = CDbl("1358")
+                        .Profondità = 1650
+                        .Larghezza = 760
+                        .Altezza = 1358
 
-                        .Peso = CDbl("375")
+                        .Peso = 375
                     End If
                     If Units = "UK" Then
-                        .Profondità = Val("64.96")
-                        .Larghezza = Val("29.9")
-                        .Altezza = Val("53.46")
+                        .Profondità = 64.96
+                        .Larghezza = 29.9
+                        .Altezza = 53.46
 
-                        .Peso = Val("826.7")
+                        .Peso = 826.7
                     End If
                     .NumeroDiVentilatori = 2
                     .AttacchiAcqua = " 1'' 1/4 "
-                    .CapacitàSerbatoio = CDbl("100")
+                    .CapacitàSerbatoio = 100
                     .ClasseProtezioneElettrica = "IP54"
                 Case 57
                     If HERTZ50 = 1 Then .AlimentazioneElettrica = "400/3/50" Else .AlimentazioneElettrica = "460/3/60"
                     If Units = "IT" Then
-                        .Profondità = CDbl("2200")
-                        .Larghezza = CDbl("760")
-                        .Altezza = CDbl("1358")
+                        .Profondità = 2200
+                        .Larghezza = 760
+                        .Altezza = 1358
 
-                        .Peso = CDbl("500")
+                        .Peso = 500
                     End If
                     If Units = "UK" Then
-                        .Profondità = Val("86.6")
-                        .Larghezza = Val("29.92")
-                        .Altezza = Val("53.46")
+                        .Profondità = 86.6
+                        .Larghezza = 29.92
+                        .Altezza = 53.46
 
-                        .Peso = CDbl("1102")
+                        .Peso = 1102
                     End If
                     .NumeroDiVentilatori = 3
                     .AttacchiAcqua = " 1'' 1/2 "
-                    .CapacitàSerbatoio = CDbl("200")
+                    .CapacitàSerbatoio = 200
                     .ClasseProtezioneElettrica = "IP54"
                 Case 76
                     If HERTZ50 = 1 Then .AlimentazioneElettrica = "400/3/50" Else .AlimentazioneElettrica = "460/3/60"
                     If Units = "IT" Then
-                        .Profondità = CDbl("2200")
-                        .Larghezza = CDbl("898")
-                        .Altezza = CDbl("1954")
+                        .Profondità = 2200
+                        .Larghezza = 898
+                        .Altezza = 1954
 
-                        .Peso = CDbl("800")
+                        .Peso = 800
                     End If
                     If Units = "UK" Then
-                        .Profondità = Val("86.6")
-                        .Larghezza = Val("35.35")
-                        .Altezza = Val("76.93")
+                        .Profondità = 86.6
+                        .Larghezza = 35.35
+                        .Altezza = 76.93
 
-                        .Peso = Val("1763.7")
+                        .Peso = 1763.7
                     End If
                     .NumeroDiVentilatori = 3
                     .AttacchiAcqua = " 2'' "
-                    .CapacitàSerbatoio = CDbl("300")
+                    .CapacitàSerbatoio = 300
                     .ClasseProtezioneElettrica = "IP54"
                 Case 90
                     If HERTZ50 = 1 Then .AlimentazioneElettrica = "400/3/50" Else .AlimentazioneElettrica = "460/3/60"
                     If Units = "IT" Then
-                        .Profondità = CDbl("2200")
-                        .Larghezza = CDbl("898")
-                        .Altezza = CDbl("1954")
+                        .Profondità = 2200
+                        .Larghezza = 898
+                        .Altezza = 1954
 
-                        .Peso = CDbl("900")
+                        .Peso = 900
                     End If
                     If Units = "UK" Then
-                        .Profondità = Val("86.6")
-                        .Larghezza = Val("35.35")
-                        .Altezza = Val("76.93")
+                        .Profondità = 86.6
+                        .Larghezza = 35.35
+                        .Altezza = 76.93
 
-                        .Peso = Val("1984.2")
+                        .Peso = 1984.2
                     End If
                     .NumeroDiVentilatori = 3
                     .AttacchiAcqua = " 2'' "
-                    .CapacitàSerbatoio = CDbl("300")
+                    .CapacitàSerbatoio = 300
                     .ClasseProtezioneElettrica = "IP54"
                 Case 116
                     If HERTZ50 = 1 Then .AlimentazioneElettrica = "400/3/50" Else .AlimentazioneElettrica = "460/3/60"
                     If Units = "IT" Then
-                        .Profondità = CDbl("2200")
-                        .Larghezza = CDbl("898")
-                        .Altezza = CDbl("1954")
+                        .Profondità = 2200
+                        .Larghezza = 898
+                        .Altezza = 1954
 
-                        .Peso = CDbl("1000")
+                        .Peso = 1000
                     End If
                     If Units = "UK" Then
-                        .Profondità = Val("86.6")
-                        .Larghezza = Val("35.35")
-                        .Altezza = Val("76.93")
+                        .Profondità = 86.6
+                        .Larghezza = 35.35
+                        .Altezza = 76.93
 
-                        .Peso = Val("2204.6")
+                        .Peso = 2204.6
                     End If
                     .NumeroDiVentilatori = 3
                     .AttacchiAcqua = " 2'' "
-                    .CapacitàSerbatoio = CDbl("300")
+                    .CapacitàSerbatoio = 300
                     .ClasseProtezioneElettrica = "IP54"
             End Select
         End With

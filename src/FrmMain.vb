@@ -199,9 +199,8 @@ Dim mySecondColor As Color = Color.FromArgb(13209441)
         RIFERIMENTO = ""
         CLIENTE = ""
 
-        Dim frmtmp As frmPrincipale = frmPrincipale
-        frmtmp.Show()
-        frmtmp.LblRevision.Text = LblRevision.Text
+        frmPrincipale.Show()
+        frmPrincipale.LblRevision.Text = LblRevision.Text
         frmPrincipale.Cursor = Cursors.Default
         Me.Close()
     End Sub

@@ -205,7 +205,7 @@ Dim mySecondColor As Color = Color.FromArgb(13209441)
         Me.Close()
     End Sub
 
-    Private Sub cmdcmdExit_Click(sender As Object, e As EventArgs) Handles cmdExit.Click
+    Private Sub cmdExit_Click(sender As Object, e As EventArgs) Handles cmdExit.Click
         Me.Close()
         End
     End Sub

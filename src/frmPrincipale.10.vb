@@ -210,7 +210,7 @@ Partial Public Class frmPrincipale
     End Sub
 
 
-    Private Sub MaskEdBox_11_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MaskEdBox_11.Leave
+    Private Sub MaskEdBox_11_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MaskEdBox_11.Leave
         MaskedBox_LostFocus()
     End Sub
 
@@ -229,7 +229,7 @@ Partial Public Class frmPrincipale
         MemorizzaMaskEdBox()
     End Sub
 
-    Private Sub MaskEdBox_1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MaskEdBox_1.Leave
+    Private Sub MaskEdBox_1_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MaskEdBox_1.Leave
         MemorizzaMaskEdBox()
         ConvertiDatiInput()
         Portata_Prevista = Calcola_Portata()

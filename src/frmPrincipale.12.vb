@@ -162,27 +162,27 @@ Partial Public Class frmPrincipale
         creaPDF(Me)
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDeseleziona.Click
+    Private Sub btnDeseleziona_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDeseleziona.Click
         ToolStripMenuItem2_Click(sender, e)
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSeleziona.Click
+    Private Sub btnSeleziona_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSeleziona.Click
         ToolStripMenuItem1_Click(sender, e)
     End Sub
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPdf.Click
+    Private Sub btnPdf_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPdf.Click
         creaPDF(Me)
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnXLS.Click
+    Private Sub btnXLS_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnXLS.Click
         ExcelToolStripMenuItem_Click(sender, e)
     End Sub
 
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDoc.Click
+    Private Sub btnDoc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDoc.Click
         WordToolStripMenuItem_Click(sender, e)
     End Sub
 
-    Private Sub dd(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SSTab1.MouseClick
+    Private Sub SSTab1_MouseClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SSTab1.MouseClick
         If (SSTab1.SelectedIndex = 0) Then
             pnlComandi.Visible = False
         Else
@@ -219,7 +219,7 @@ Partial Public Class frmPrincipale
         lblNota1.Text = ""
     End Sub
 
-    Private Sub MaskEdBox_11_TextChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MaskEdBox_14.Leave, MaskEdBox_9.Leave, MaskEdBox_4.Leave, MaskEdBox_8.Leave, MaskEdBox_11.Leave, MaskEdBox_1.Leave, MaskEdBox_6.Leave, MaskEdBox_3.Leave, MaskEdBox_13.Leave, MaskEdBox_12.Leave, MaskEdBox_0.Leave, txtChillerInOutput.Leave
+    Private Sub MaskEdBox_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MaskEdBox_14.Leave, MaskEdBox_9.Leave, MaskEdBox_4.Leave, MaskEdBox_8.Leave, MaskEdBox_11.Leave, MaskEdBox_1.Leave, MaskEdBox_6.Leave, MaskEdBox_3.Leave, MaskEdBox_13.Leave, MaskEdBox_12.Leave, MaskEdBox_0.Leave, txtChillerInOutput.Leave
         Dim mybox As TextBox
         mybox = CType(sender, TextBox)
         ' Empty or non-numeric text becomes 0 when the box loses focus.

@@ -8,7 +8,7 @@ Public Class AutomaticoTests
         Radio(p, condensazione).Checked = True
         p.MaskEdBox_1.Text = carico
         ' Leaving the box, as a person does on the way to GO.
-        Evento(p, "MaskEdBox_1_TextChanged", p.MaskEdBox_1, EventArgs.Empty)
+        Evento(p, "MaskEdBox_1_Leave", p.MaskEdBox_1, EventArgs.Empty)
         Return p
     End Function
 
@@ -95,7 +95,7 @@ Public Class AutomaticoTests
         Assert.InRange(portata, 3.2, 3.7)
 
         p.MaskEdBox_11.Text = (portata * 2).ToString
-        Evento(p, "MaskEdBox_11_TextChanged", p.MaskEdBox_11, EventArgs.Empty)
+        Evento(p, "MaskEdBox_11_Leave", p.MaskEdBox_11, EventArgs.Empty)
         Assert.Equal(40.0, CDbl(p.MaskEdBox_1.Text), 0)
     End Sub
 End Class

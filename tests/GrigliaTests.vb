@@ -6,9 +6,9 @@ Public Class GrigliaTests
     <Fact>
     Public Sub SpuntaTutteETogliTutte()
         Dim p = TreColonne()
-        Evento(p, "Button1_Click", p.btnDeseleziona, EventArgs.Empty)
+        Evento(p, "btnDeseleziona_Click", p.btnDeseleziona, EventArgs.Empty)
         Assert.Equal("False,False,False", Spunte(p))
-        Evento(p, "Button2_Click", p.btnSeleziona, EventArgs.Empty)
+        Evento(p, "btnSeleziona_Click", p.btnSeleziona, EventArgs.Empty)
         Assert.Equal("True,True,True", Spunte(p))
     End Sub
 

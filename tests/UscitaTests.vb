@@ -14,14 +14,14 @@ Public Class UscitaTests
     Public Sub IlPdfHaSeiModelliAPagina()
         Dim p = TreColonne()
         File.Delete("Seldelio Lanrotec.pdf")
-        Evento(p, "Button4_Click", p.btnPdf, EventArgs.Empty)
+        Evento(p, "btnPdf_Click", p.btnPdf, EventArgs.Empty)
         Assert.Equal(1, PaginePdf)
 
         For Each modello In {"ICEP 007 - W", "ICEP 010 - W", "ICEP 014 - W", "ICEP 020 - W"}
             Scegli(p, p.RB_Icep, p.optVentilatoriAssiali, modello)
             Go(p)
         Next
-        Evento(p, "Button4_Click", p.btnPdf, EventArgs.Empty)
+        Evento(p, "btnPdf_Click", p.btnPdf, EventArgs.Empty)
         Assert.Equal(2, PaginePdf)
     End Sub
 
@@ -31,7 +31,7 @@ Public Class UscitaTests
         p.ChillerGridOutput.Rows(25).Cells(3).Value = False
         Risposte.Salva = Path.Combine(Path.GetTempPath, "griglia.xls")
         File.Delete(Risposte.Salva)
-        Evento(p, "Button3_Click", p.btnXLS, EventArgs.Empty)
+        Evento(p, "btnXLS_Click", p.btnXLS, EventArgs.Empty)
 
         Dim righe = File.ReadAllLines(Risposte.Salva)
         Assert.Equal({"CHILLER model", "Unit", "ICEP 002 - W", "ICEP 005 - W"}, righe(0).Split(vbTab))
@@ -39,7 +39,7 @@ Public Class UscitaTests
 
         ' A file that cannot be written is reported.
         Risposte.Salva = "/proc/griglia.xls"
-        Evento(p, "Button3_Click", p.btnXLS, EventArgs.Empty)
+        Evento(p, "btnXLS_Click", p.btnXLS, EventArgs.Empty)
         Assert.Contains(Risposte.Testi, Function(t) t.Contains(Risposte.Salva))
     End Sub
 
@@ -48,7 +48,7 @@ Public Class UscitaTests
         Dim p = TreColonne()
         p.ChillerGridOutput.Rows(25).Cells(3).Value = False
         File.Delete("Document1.txt")
-        Evento(p, "Button5_Click", p.btnDoc, EventArgs.Empty)
+        Evento(p, "btnDoc_Click", p.btnDoc, EventArgs.Empty)
 
         Dim testo = File.ReadAllText("Document1.txt")
         Assert.Contains("ICEP 005 - W", testo)

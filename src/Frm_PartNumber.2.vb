@@ -20,7 +20,7 @@ Partial Public Class Frm_PartNumber
     ''' each visible row's code into h under the control's name, so every control is filled at most
     ''' once per table.
     ''' </summary>
-    Private Sub verfica_GruppoOpzioni(ByVal tbp As TableLayoutPanel, ByVal sel As String, ByVal startIndex As Integer, ByVal myId As Integer, ByRef h As Hashtable, Optional ByVal cb As Boolean = False, Optional ByVal valutaFase As Boolean = False, Optional ByVal valutaMinTempAmb As Boolean = False)
+    Private Sub verifica_GruppoOpzioni(ByVal tbp As TableLayoutPanel, ByVal sel As String, ByVal startIndex As Integer, ByVal myId As Integer, ByRef h As Hashtable, Optional ByVal cb As Boolean = False, Optional ByVal valutaFase As Boolean = False, Optional ByVal valutaMinTempAmb As Boolean = False)
         Dim taO1 As New ChillerDataSetTableAdapters.Q_chillerToOpzioniTableAdapter
         Using taO1
             Dim dtO As ChillerDataSet.Q_chillerToOpzioniDataTable = taO1.GetDataByID_Chiller(myId)

@@ -115,16 +115,16 @@ Partial Public Class Frm_PartNumber
         loaded = False
 
         ht.Clear()
-        verfica_GruppoOpzioni(TableLayoutOption1, "ID_OPT=1" & cnd, 1, id, ht, False, False, False)
-        verfica_GruppoOpzioni(TableLayoutOption2, "ID_OPT=2", 6, id, ht, False, True, False)
-        verfica_GruppoOpzioni(TableLayoutOption3, "ID_OPT=3" & cnd, 11, id, ht, False, False, False)
-        verfica_GruppoOpzioni(TableLayoutOption4, "ID_OPT=4" & cnd, 16, id, ht, False, False, False)
-        verfica_GruppoOpzioni(TableLayoutOption5, "ID_OPT=5" & cnd, 21, id, ht, False, False, False)
-        verfica_GruppoOpzioni(TableLayoutOption6, "ID_OPT=6" & cnd, 26, id, ht, False, False, True)
-        verfica_GruppoOpzioni(TableLayoutOption7, "ID_OPT=7" & cnd, 31, id, ht, False, False, False)
-        verfica_GruppoOpzioni(TableLayoutOption8, "ID_OPT=8" & cnd, 36, id, ht, False, False, False)
-        verfica_GruppoOpzioni(TableLayoutOption9, "ID_OPT=9" & cnd, 41, id, ht, False, False, False)
-        verfica_GruppoOpzioni(TableLayoutOption10, "ID_OPT=10" & cnd, 46, id, ht, True, False, False)
+        verifica_GruppoOpzioni(TableLayoutOption1, "ID_OPT=1" & cnd, 1, id, ht, False, False, False)
+        verifica_GruppoOpzioni(TableLayoutOption2, "ID_OPT=2", 6, id, ht, False, True, False)
+        verifica_GruppoOpzioni(TableLayoutOption3, "ID_OPT=3" & cnd, 11, id, ht, False, False, False)
+        verifica_GruppoOpzioni(TableLayoutOption4, "ID_OPT=4" & cnd, 16, id, ht, False, False, False)
+        verifica_GruppoOpzioni(TableLayoutOption5, "ID_OPT=5" & cnd, 21, id, ht, False, False, False)
+        verifica_GruppoOpzioni(TableLayoutOption6, "ID_OPT=6" & cnd, 26, id, ht, False, False, True)
+        verifica_GruppoOpzioni(TableLayoutOption7, "ID_OPT=7" & cnd, 31, id, ht, False, False, False)
+        verifica_GruppoOpzioni(TableLayoutOption8, "ID_OPT=8" & cnd, 36, id, ht, False, False, False)
+        verifica_GruppoOpzioni(TableLayoutOption9, "ID_OPT=9" & cnd, 41, id, ht, False, False, False)
+        verifica_GruppoOpzioni(TableLayoutOption10, "ID_OPT=10" & cnd, 46, id, ht, True, False, False)
         loaded = True
 
         For Each xx In TableLayoutOption5.Controls

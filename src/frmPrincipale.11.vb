@@ -22,7 +22,7 @@ Partial Public Class frmPrincipale
     ''' Selezione_Attuale and renders it. On Error Resume Next means a value that fails to convert
     ''' leaves that property as it was and the copy goes on.
     ''' </summary>
-    Sub GeneraOutputAtuomatico(ByVal N As Integer, Optional ByVal M As Integer = 0)
+    Sub GeneraOutputAutomatico(ByVal N As Integer, Optional ByVal M As Integer = 0)
 
         On Error Resume Next
 

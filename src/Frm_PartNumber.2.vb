@@ -266,7 +266,7 @@ Partial Public Class Frm_PartNumber
             Case 11, 12, 13, 14, 15
                 PartNumber(6) = Trim(value)
                 ' Only the pump group refreshes the available pump head.
-                prevalenzaPompaSelezionata = CacciaApertaPrevalenzaPompa(value, id)
+                prevalenzaPompaSelezionata = PrevalenzaDisponibilePompa(value, id)
             Case 16, 17, 18, 19, 20
                 PartNumber(7) = Trim(value)
             Case 21, 22, 23, 24, 25
@@ -343,7 +343,7 @@ Partial Public Class Frm_PartNumber
     ''' Maps a pump code to the machine's available head column. "00"/"0000" means no pump, and an
     ''' unknown code gives "no Data".
     ''' </summary>
-    Private Function CacciaApertaPrevalenzaPompa(ByVal valore As String, ByVal IdMacchina As Integer) As String
+    Private Function PrevalenzaDisponibilePompa(ByVal valore As String, ByVal IdMacchina As Integer) As String
         Dim ret As String = "-"
         Dim ta1 As New ChillerDataSetTableAdapters.tblPage1_chillerTableAdapter
         ' First throws if the machine id has no row.

@@ -13,7 +13,7 @@ Partial Public Class frmPrincipale
 
             '------------AGGIUNGE LA COLONNA CON I DATI DELLA SELEZIONE---
             If optFarenheit.Checked Then
-                Conv_Btu = 56.86902722
+                Conv_Btu = UM.Kw_BTUmin
             Else
                 Conv_Btu = 1
             End If

@@ -23,8 +23,6 @@ Partial Public Class frmPrincipale
 
         Dim C_fan
 
-        Dim Clz As String
-
         Dim Clz_e, Clz_g, S_usc, S_usc_g, Stemp_amb, Stemp_amb_m As Double
 
         Dim g, p As Integer

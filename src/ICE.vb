@@ -198,7 +198,7 @@ Partial Module ICE
                 pressione_mandata_ICE(6) = 15.15
                 Portata_ICE(6) = 1412
 
-                pressione_aspirazione_ICE(7) = 2.61
+                pressione_aspirazione_ICE(7) = 3.61
                 pressione_mandata_ICE(7) = 13.76
                 Portata_ICE(7) = 1155
 

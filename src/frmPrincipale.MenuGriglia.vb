@@ -276,7 +276,7 @@ Partial Public Class frmPrincipale
         ' Stops before Word is started when the grid has no columns.
         If DataG.Columns.Count = 0 Then Exit Sub
         Dim wrdApp As New Word.Application()
-        Dim wrdDoc As New Word.Document()
+        Dim wrdDoc As Word.Document
         wrdDoc = wrdApp.Documents.Add()
         Dim wrd As Word.Application = wrdApp
         Dim Selezioni As Integer = 0

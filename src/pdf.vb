@@ -28,6 +28,7 @@ Module pdf
     ''' This builds the comparison sheet: one page for every six model columns of ChillerGridOutput,
     ''' with labels, units, values, dimensions, notes and footer. It is saved under a fixed name in
     ''' the current directory, replacing the previous file, then opened with the associated program.
+    ''' A save that fails is reported, and nothing is opened.
     ''' </summary>
     Sub creaPDF(ByVal myfrm As frmPrincipale)
         ' With On Error Resume Next, any statement that raises an error is skipped and the next
@@ -333,7 +334,9 @@ Module pdf
         Next
 
         Dim filename As String = "Seldelio Lanrotec.pdf"
+        Err.Clear()
         myDocument.Save(filename)
+        If Err.Number <> 0 Then MsgBox(Err.Description, MsgBoxStyle.Exclamation) : Exit Sub
 
         Process.Start(filename)
     End Sub
@@ -341,7 +344,7 @@ Module pdf
     ''' <summary>
     ''' This builds a one-page sheet for the grid column chosen in the part-number form: data rows,
     ''' pump head, dimensions, part number and selected options. It is saved under its own fixed
-    ''' name and opened.
+    ''' name and opened. A save that fails is reported, and nothing is opened.
     ''' </summary>
     Sub creaPDFOpzioni(ByRef myfrmPrincipale As frmPrincipale, ByRef myfrmPartNumber As Frm_PartNumber)
         On Error Resume Next
@@ -756,7 +759,9 @@ Module pdf
         End Select
 
         Dim filename As String = "SeldelioLanrotec_Hyperchill_Configurator.pdf"
+        Err.Clear()
         myDocument.Save(filename)
+        If Err.Number <> 0 Then MsgBox(Err.Description, MsgBoxStyle.Exclamation) : Exit Sub
 
         Process.Start(filename)
     End Sub

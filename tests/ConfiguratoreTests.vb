@@ -72,6 +72,11 @@ Public Class ConfiguratoreTests
         IO.File.Delete(file)
         IO.File.Delete("SeldelioLanrotec_Hyperchill_Configurator.pdf")
         Configura("ICE", "ICE 090", Sub(f)
+                                        ' A sheet that cannot be saved is reported.
+                                        Directory.CreateDirectory("SeldelioLanrotec_Hyperchill_Configurator.pdf")
+                                        f.cmdStampa.PerformClick()
+                                        Directory.Delete("SeldelioLanrotec_Hyperchill_Configurator.pdf")
+                                        Assert.Contains(Risposte.Testi, Function(t) t.Contains("Configurator.pdf"))
                                         f.cmdStampa.PerformClick()
                                         ' A file that cannot be written is reported.
                                         Risposte.Salva = "/proc/configurazione.xlsx"

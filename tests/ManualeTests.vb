@@ -38,6 +38,19 @@ Public Class ManualeTests
         Assert.True(CDbl(Cella(p, 0, 3)) < CDbl(Cella(p, 0, 2)))
     End Sub
 
+    ' The first guess of the suction pressure falls with the inlet water temperature, below 5 °C too.
+    <Fact>
+    Public Sub LaPressioneDiPrimoTentativoScendeConLaTemperatura()
+        Dim pressioni As New List(Of Double)
+        For Each t In {2, 0, -2}
+            TINGC = t
+            TOUTC = t - 5
+            Valori_Primo_Tentativo_ICE(15)
+            pressioni.Add(Pressione_aspiraz_compress_bara)
+        Next
+        Assert.Equal(pressioni.OrderByDescending(Function(x) x), pressioni)
+    End Sub
+
     <Fact>
     Public Sub InFahrenheitLeCaselleELaValutazioneSonoConvertite()
         Dim p = ApriPrincipale()

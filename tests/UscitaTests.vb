@@ -23,6 +23,13 @@ Public Class UscitaTests
         Next
         Evento(p, "btnPdf_Click", p.btnPdf, EventArgs.Empty)
         Assert.Equal(2, PaginePdf)
+
+        ' A sheet that cannot be saved is reported.
+        File.Delete("Seldelio Lanrotec.pdf")
+        Directory.CreateDirectory("Seldelio Lanrotec.pdf")
+        Evento(p, "btnPdf_Click", p.btnPdf, EventArgs.Empty)
+        Directory.Delete("Seldelio Lanrotec.pdf")
+        Assert.Contains(Risposte.Testi, Function(t) t.Contains("Seldelio Lanrotec.pdf"))
     End Sub
 
     <Fact>
